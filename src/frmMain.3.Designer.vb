@@ -1,0 +1,62 @@
+Partial Class frmMain
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents bbnewPic As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbEditProfile As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bwFavorites As System.ComponentModel.BackgroundWorker
+    Friend WithEvents FavoritesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents FavoritesTableAdapter As TwittXClient.TwittXClientDataSetTableAdapters.FavoritesTableAdapter
+    Friend WithEvents XtraTabPage2 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents DataRepeater4 As Microsoft.VisualBasic.PowerPacks.DataRepeater
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents pbRemoveFav As System.Windows.Forms.PictureBox
+    Friend WithEvents pbFavReply As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox12 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents GroupControl4 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents bbSettings As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BBClose As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents bbAtReplies As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbLogOut As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GroupControl7 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents XtraTabPage1 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents GroupControl6 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents DataRepeater5 As Microsoft.VisualBasic.PowerPacks.DataRepeater
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents pbRemoveMention As System.Windows.Forms.PictureBox
+    Friend WithEvents pbMentionFav As System.Windows.Forms.PictureBox
+    Friend WithEvents pbMentionReply As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox16 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents GroupControl5 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents cmdRefreshMentions As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents txtMentionChar As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents txtMentionDirect As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox11 As System.Windows.Forms.PictureBox
+    Friend WithEvents cmdMentionClear As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdMentionUpdate As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents txtMentionUpdate As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents bwMentions As System.ComponentModel.BackgroundWorker
+    Friend WithEvents GroupControl8 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents cmdFavnext As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdFavHome As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdFavprevious As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents bbSearch As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bwRefreshData As System.ComponentModel.BackgroundWorker
+    Friend WithEvents GroupControl9 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl10 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents tmAutoUpdate As System.Windows.Forms.Timer
+    Friend WithEvents DefaultToolTipController1 As DevExpress.Utils.DefaultToolTipController
+
+End Class

@@ -8,6 +8,7 @@ Imports System.Threading
 Imports System.Xml
 #End Region
 
+Namespace Framework
 #Region "TwittX API Client Class"
 
 ''' <summary>
@@ -51,7 +52,7 @@ Imports System.Xml
             Dim proxy As New WebProxy(uri)
             proxy.BypassProxyOnLocal = False
 
-            Dim request As HttpWebRequest = CType(WebRequest.Create("http://twitter.com/statuses/update.xml"), HttpWebRequest)
+            Dim request As HttpWebRequest = CType(WebRequest.Create(My.Settings.TwitterUrl & "statuses/update.xml"), HttpWebRequest)
 
 
             If BypassProxy = False Then
@@ -83,7 +84,7 @@ Imports System.Xml
             Dim EndAt As Integer = 0
 
 
-            URL = "http://www.twitter.com/" & username
+            URL = My.Settings.TwitterUrl & username
 
 
             Dim request As HttpWebRequest = WebRequest.Create(URL)
@@ -143,7 +144,7 @@ Imports System.Xml
         Dim sMessage As String = String.Empty
         Dim reponseString As String = String.Empty
 
-        sMessage = String.Format("http://twitter.com/direct_messages/new.xml?user={0}&text={1}", rUsername, rMessage)
+        sMessage = String.Format(My.Settings.TwitterUrl & "direct_messages/new.xml?user={0}&text={1}", rUsername, rMessage)
         Dim request As HttpWebRequest = TryCast(HttpWebRequest.Create(sMessage), HttpWebRequest)
         request.Credentials = New NetworkCredential(Globals.myUsername, Globals.myPassword)
         request.Method = "POST"
@@ -164,7 +165,7 @@ Imports System.Xml
     ''' <remarks> Expects 2 Strings,Your Username, User Account</remarks>
     ''' </summary>
     Public Function IsFollowing(ByVal username1 As String, ByVal username2 As String)
-        Dim requestUrl As String = "http://twitter.com/friendships/exists.xml?user_a=" + username1 + "&user_b=" + username2
+        Dim requestUrl As String = My.Settings.TwitterUrl & "friendships/exists.xml?user_a=" + username1 + "&user_b=" + username2
         Dim request As HttpWebRequest = TryCast(HttpWebRequest.Create(requestUrl), HttpWebRequest)
         request.Credentials = New NetworkCredential(Globals.myUsername, Globals.myPassword)
         request.Method = "GET"
@@ -188,16 +189,15 @@ Imports System.Xml
         Dim strResponse As String = String.Empty
 
 
-        strRequestURL = "http://twitter.com/friendships/create/"
+        strRequestURL = My.Settings.TwitterUrl & "friendships/create/"
 
-
-        Dim uri As New Uri(ProxyServer.ToString)
-        Dim proxy As New WebProxy(uri)
-        proxy.BypassProxyOnLocal = False
 
         Dim request As HttpWebRequest = TryCast(HttpWebRequest.Create(strRequestURL), HttpWebRequest)
 
         If BypassProxy = False Then
+            Dim uri As New Uri(ProxyServer.ToString)
+            Dim proxy As New WebProxy(uri)
+            proxy.BypassProxyOnLocal = False
             request.Proxy = proxy
         End If
 
@@ -227,7 +227,7 @@ Imports System.Xml
     ''' </summary>
     ''' <param name="User">Specifies The Username you want to follow</param>
     Public Function FollowUser(ByVal User As String)
-        Dim uri = String.Format("http://twitter.com/friendships/create/{0}.xml", User)
+        Dim uri = String.Format(My.Settings.TwitterUrl & "friendships/create/{0}.xml", User)
 
         Dim URI1 As New Uri(uri)
         PerformWebRequest(URI1, "POST")
@@ -236,7 +236,7 @@ Imports System.Xml
     End Function
 
     Public Function DirectMessage(ByVal userID As String, ByVal message As String)
-        Dim apiURL = String.Format("http://twitter.com/direct_messages/new.xml?user={0}&text={1}", userID, HttpUtility.UrlEncode(message))
+        Dim apiURL = String.Format(My.Settings.TwitterUrl & "direct_messages/new.xml?user={0}&text={1}", userID, HttpUtility.UrlEncode(message))
 
         Dim URI As New Uri(apiURL)
         PerformWebRequest(URI, "POST")
@@ -249,7 +249,7 @@ Imports System.Xml
     ''' RemoveFollower() - Try Removing A User from your follower List
     ''' </summary>
     Public Function RemoveFollower(ByVal rUsername As String)
-        Dim apiURL = String.Format("http://twitter.com/friendships/destroy/{0}.xml", rUsername)
+        Dim apiURL = String.Format(My.Settings.TwitterUrl & "friendships/destroy/{0}.xml", rUsername)
 
         Dim URI As New Uri(apiURL)
         PerformWebRequest(URI, "POST")
@@ -261,7 +261,7 @@ Imports System.Xml
     ''' Gets the Most Recent Direct Messages Sent to User
     ''' </summary>
     Public Function GetDirectMessages(ByVal rUsername As String, ByVal Count As String)
-        Dim apiURL = String.Format("http://twitter.com/direct_messages.xml?count={0}", Count)
+        Dim apiURL = String.Format(My.Settings.TwitterUrl & "direct_messages.xml?count={0}", Count)
 
         Dim URI As New Uri(apiURL)
         PerformWebRequest(URI, "GET")
@@ -273,7 +273,7 @@ Imports System.Xml
     ''' AddFavorite() - Add A Status As Favorite
     ''' </summary>
     Public Function AddFavorite(ByVal Username As String, ByVal Password As String, ByVal StatusId As Integer)
-        Dim uri = String.Format("http://twitter.com/favorites/create/{0}.xml", StatusId)
+        Dim uri = String.Format(My.Settings.TwitterUrl & "favorites/create/{0}.xml", StatusId)
 
         Dim URI1 As New Uri(uri)
         PerformWebRequest(URI1, "POST")
@@ -285,7 +285,7 @@ Imports System.Xml
     ''' DestroyFavorite - The method does the Opposite of Add Favorite()
     ''' </summary>
     Public Function DestroyFavorite(ByVal Username As String, ByVal Password As String, ByVal StatusId As Integer)
-        Dim uri = String.Format("http://twitter.com/favorites/destroy/{0}.xml", StatusId)
+        Dim uri = String.Format(My.Settings.TwitterUrl & "favorites/destroy/{0}.xml", StatusId)
 
         Dim URI1 As New Uri(uri)
         PerformWebRequest(URI1, "POST")
@@ -297,7 +297,7 @@ Imports System.Xml
     ''' DestroyDirectMsg() - Tries To Delete a Receive/Sent Direct Message
     ''' </summary>
     Public Function DestroyDirectMsg(ByVal Username As String, ByVal Password As String, ByVal Message_Id As Integer)
-        Dim uri = String.Format("http://twitter.com/direct_messages/destroy/{0}.xml", Message_Id)
+        Dim uri = String.Format(My.Settings.TwitterUrl & "direct_messages/destroy/{0}.xml", Message_Id)
 
         Dim URI1 As New Uri(uri)
         PerformWebRequest(URI1, "POST")
@@ -344,7 +344,7 @@ Imports System.Xml
         Dim strRequestURL As String = String.Empty
         Dim strResponse As String = String.Empty
 
-        strRequestURL = String.Format("http://twitter.com/friendships/destroy/{0}.xml", username)
+        strRequestURL = String.Format(My.Settings.TwitterUrl & "friendships/destroy/{0}.xml", username)
 
         Dim request As HttpWebRequest = TryCast(HttpWebRequest.Create(strRequestURL), HttpWebRequest)
 
@@ -374,7 +374,7 @@ Imports System.Xml
     ''' MyRate() - How Many Calls Does The User Have Left?
     ''' </summary>
     Public Function MyRate(ByVal username As String, ByVal password As String)
-        Dim requestUrl As String = "http://twitter.com/account/rate_limit_status.xml"
+        Dim requestUrl As String = My.Settings.TwitterUrl & "account/rate_limit_status.xml"
         Dim request As HttpWebRequest = TryCast(HttpWebRequest.Create(requestUrl), HttpWebRequest)
 
         request.Credentials = New NetworkCredential(username, password)
@@ -401,15 +401,14 @@ Imports System.Xml
         Dim strRequestURL As String = String.Empty
         Dim strResponse As String = String.Empty
 
-        strRequestURL = String.Format("http://twitter.com/blocks/create/{0}.xml", BlockUserID)
-
-        ' Create Proxy Server Url
-        Dim uri As New Uri(ProxyServer.ToString)
-        Dim proxy As New WebProxy(uri)
-        proxy.BypassProxyOnLocal = False
+        strRequestURL = String.Format(My.Settings.TwitterUrl & "blocks/create/{0}.xml", BlockUserID)
 
         Dim request As HttpWebRequest = TryCast(HttpWebRequest.Create(strRequestURL), HttpWebRequest)
         If BypassProxy = False Then
+            ' Create Proxy Server Url
+            Dim uri As New Uri(ProxyServer.ToString)
+            Dim proxy As New WebProxy(uri)
+            proxy.BypassProxyOnLocal = False
             request.Proxy = proxy
         End If
 
@@ -435,7 +434,7 @@ Imports System.Xml
     ''' <remarks>Status Count Returns 200, OK</remarks>
     Public Function GetFriendTimeline(ByVal username As String, ByVal password As String, ByVal Page As Integer, ByVal SaveLocation As String)
 
-        Dim requestUrl As String = String.Format("http://twitter.com/statuses/friends_timeline.xml?page={0}", Page)
+        Dim requestUrl As String = String.Format(My.Settings.TwitterUrl & "statuses/friends_timeline.xml?page={0}", Page)
         Dim request As HttpWebRequest = TryCast(HttpWebRequest.Create(requestUrl), HttpWebRequest)
 
         request.Credentials = New NetworkCredential(username, password)
@@ -469,7 +468,7 @@ Imports System.Xml
     ''' <remarks>Status Count Returns 200, OK</remarks>
     Public Function GetFriendTimelineCount(ByVal username As String, ByVal password As String, ByVal Count As Integer, ByVal SaveLocation As String)
 
-        Dim requestUrl As String = String.Format("http://twitter.com/statuses/friends_timeline.xml?Count={0}", Count)
+        Dim requestUrl As String = String.Format(My.Settings.TwitterUrl & "statuses/friends_timeline.xml?Count={0}", Count)
         Dim request As HttpWebRequest = TryCast(HttpWebRequest.Create(requestUrl), HttpWebRequest)
 
         request.Credentials = New NetworkCredential(username, password)
@@ -495,7 +494,7 @@ Imports System.Xml
     ''' <param name="SaveLocation">Desired Save Location</param>
     ''' <remarks>PageNum Returns 200, OK</remarks>
     Public Function GetFavorites(ByVal username As String, ByVal password As String, ByVal PageNum As Integer, ByVal SaveLocation As String)
-        Dim requestUrl As String = String.Format("http://twitter.com/favorites.xml?page={0}", PageNum)
+        Dim requestUrl As String = String.Format(My.Settings.TwitterUrl & "favorites.xml?page={0}", PageNum)
         Dim request As HttpWebRequest = TryCast(HttpWebRequest.Create(requestUrl), HttpWebRequest)
 
         request.Credentials = New NetworkCredential(username, password)
@@ -522,7 +521,7 @@ Imports System.Xml
     ''' <param name="SaveLocation">Desired Save Location</param>
     ''' <remarks>Count Returns 200, OK</remarks>
     Public Function GetMentions(ByVal username As String, ByVal password As String, ByVal Count As Integer, ByVal SaveLocation As String)
-        Dim requestUrl As String = String.Format("http://twitter.com/statuses/mentions.xml?count={0}", Count)
+        Dim requestUrl As String = String.Format(My.Settings.TwitterUrl & "statuses/mentions.xml?count={0}", Count)
         Dim request As HttpWebRequest = TryCast(HttpWebRequest.Create(requestUrl), HttpWebRequest)
 
         request.Credentials = New NetworkCredential(username, password)
@@ -548,7 +547,7 @@ Imports System.Xml
     ''' <param name="Source">[String] Client Used</param>
     ''' <remarks>Update Returns 200, OK</remarks>
     Public Function PostUpdate(ByVal username As String, ByVal password As String, ByVal UpdateTXT As String, ByVal Source As String)
-        Dim requestUrl As String = String.Format("http://twitter.com/statuses/update.xml?status={0}&source={1}", UpdateTXT, Source)
+        Dim requestUrl As String = String.Format(My.Settings.TwitterUrl & "statuses/update.xml?status={0}&source={1}", UpdateTXT, Source)
         Dim request1 As HttpWebRequest = TryCast(HttpWebRequest.Create(requestUrl), HttpWebRequest)
 
         If request1.Timeout >= 220000 Then
@@ -579,7 +578,7 @@ Imports System.Xml
     ''' <param name="Notify">[True/False] Wheter or not to enable notifications</param>
     Public Function AddFollowerNotify(ByVal username As String, ByVal password As String, ByVal ScreenName As String, ByVal Notify As Boolean)
         Dim requestURL As String = String.Empty
-        requestURL = String.Format("http://twitter.com/friendships/create/{0}.xml?&follow={1}", ScreenName, Notify)
+        requestURL = String.Format(My.Settings.TwitterUrl & "friendships/create/{0}.xml?&follow={1}", ScreenName, Notify)
 
 
         Dim uri1 As New Uri(requestURL)
@@ -597,7 +596,7 @@ Imports System.Xml
     ''' <param name="ScreenName">[String] Screenname of the user.. </param>
     ''' <param name="SaveLocation">Desired Save Location</param>
     Public Function WhosFollowingMe(ByVal username As String, ByVal password As String, ByVal ScreenName As String, ByVal SaveLocation As String)
-        Dim requestUrl As String = String.Format("http://twitter.com/followers/ids.xml?screen_name={0}", ScreenName)
+        Dim requestUrl As String = String.Format(My.Settings.TwitterUrl & "followers/ids.xml?screen_name={0}", ScreenName)
         Dim request As HttpWebRequest = TryCast(HttpWebRequest.Create(requestUrl), HttpWebRequest)
 
         request.Credentials = New NetworkCredential(username, password)
@@ -625,7 +624,7 @@ Imports System.Xml
     ''' <param name="SaveLocation">Desired Save Location</param>
     ''' <remarks>Returns a List of ID's for ALLL the users that the specified user follows</remarks>
     Public Function ImFollowing(ByVal username As String, ByVal password As String, ByVal ScreenName As String, ByVal SaveLocation As String)
-        Dim requestUrl As String = String.Format("http://twitter.com/friends/ids.xml?screen_name={0}", ScreenName)
+        Dim requestUrl As String = String.Format(My.Settings.TwitterUrl & "friends/ids.xml?screen_name={0}", ScreenName)
         Dim request As HttpWebRequest = TryCast(HttpWebRequest.Create(requestUrl), HttpWebRequest)
 
         request.Credentials = New NetworkCredential(username, password)
@@ -652,7 +651,7 @@ Imports System.Xml
     ''' <returns>User's List Of Direct Messages Sent To Session User</returns>
     ''' </summary>
     Public Function GetDirectMessages(ByVal username As String, ByVal password As String, ByVal Count As Integer, ByVal SaveLocation As String)
-        Dim requestUrl As String = String.Format("http://twitter.com/direct_messages.xml?count={0}", Count)
+        Dim requestUrl As String = String.Format(My.Settings.TwitterUrl & "direct_messages.xml?count={0}", Count)
         Dim request As HttpWebRequest = TryCast(HttpWebRequest.Create(requestUrl), HttpWebRequest)
 
         request.Credentials = New NetworkCredential(username, password)
@@ -677,7 +676,7 @@ Imports System.Xml
     ''' <param name="Page">[Integer] Page Number</param>
     ''' <param name="SaveLocation">Desired Save Location</param>
     Public Function GetSentMessages(ByVal username As String, ByVal password As String, ByVal Page As Integer, ByVal SaveLocation As String)
-        Dim requestUrl As String = String.Format("http://twitter.com/direct_messages/sent.xml?page={0}", Page)
+        Dim requestUrl As String = String.Format(My.Settings.TwitterUrl & "direct_messages/sent.xml?page={0}", Page)
         Dim request As HttpWebRequest = TryCast(HttpWebRequest.Create(requestUrl), HttpWebRequest)
 
         request.Credentials = New NetworkCredential(username, password)
@@ -701,7 +700,7 @@ Imports System.Xml
     ''' <param name="username">[String] Your Username</param>
     ''' <param name="password">[String] Your Password</param>
     Public Function GetUserInfo(ByVal username As String, ByVal password As String)
-        Dim requestUrl As String = String.Format("http://twitter.com/users/show.xml?screen_name={0}", username)
+        Dim requestUrl As String = String.Format(My.Settings.TwitterUrl & "users/show.xml?screen_name={0}", username)
         Dim request As HttpWebRequest = TryCast(HttpWebRequest.Create(requestUrl), HttpWebRequest)
 
         request.Credentials = New NetworkCredential(username, password)
@@ -730,7 +729,7 @@ Public Class SearchTwitter
     ''' <param name="username">[String] Your Username</param>
     ''' <param name="password">[String] Your Password</param>
     Public Function SearchWords(ByVal username As String, ByVal password As String, ByVal SearchPhrase As String, ByVal SaveLocation As String)
-        Dim requestUrl As String = String.Format("http://search.twitter.com/search.atom?q={0}", SearchPhrase)
+        Dim requestUrl As String = String.Format(My.Settings.TwitterUrl & "search.atom?q={0}", SearchPhrase)
         Dim request As HttpWebRequest = TryCast(HttpWebRequest.Create(requestUrl), HttpWebRequest)
 
         request.Credentials = New NetworkCredential(username, password)
@@ -786,7 +785,7 @@ Public Class MyProfile
     ''' <param name="File">File Location</param>
     ''' <param name="mUsername">User's Username</param>
     Public Function UpdateImage(ByVal File As String, ByVal mUsername As String)
-        Dim uri1 As New Uri("http://twitter.com/account/update_profile_image.xml")
+        Dim uri1 As New Uri(My.Settings.TwitterUrl & "account/update_profile_image.xml")
         FileWebRequest(uri1, File, "POST")
 
         Return Nothing
@@ -796,7 +795,7 @@ Public Class MyProfile
     ''' NewImage() Tries to Update A User's Profile Image
     ''' </summary>
     Public Function NewImage(ByVal FileName As String, ByVal Username As String)
-        Dim requestUrl As String = String.Format("http://twitter.com/account/update_profile_image.xml")
+        Dim requestUrl As String = String.Format(My.Settings.TwitterUrl & "account/update_profile_image.xml")
         Dim RewriteFile As Byte()
         Dim Request As System.Net.HttpWebRequest = DirectCast(Net.WebRequest.Create(requestUrl), Net.HttpWebRequest)
         Request.ContentType = "multipart/form-data" '// Can Change Accordingly
@@ -866,3 +865,4 @@ Public Class MyProfile
 #End Region
 End Class
 #End Region
+End Namespace

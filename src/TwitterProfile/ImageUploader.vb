@@ -26,7 +26,7 @@ Namespace TwitterProfile
             Dim RandomImage As New UpdateProfile
             Dim RandomFileName As String = RandomImage.RandomNumber(9999999, 999999)
             'Create the Http webRequest
-            Dim UploadHttpRequest As HttpWebRequest = WebRequest.Create("https://twitter.com/account/update_profile_image.xml")
+            Dim UploadHttpRequest As HttpWebRequest = WebRequest.Create(My.Settings.TwitterUrl & "account/update_profile_image.xml")
             UploadHttpRequest.Credentials = New NetworkCredential(Globals.myUsername, Globals.myPassword)
             'This is still Buggy but work on 90% success
             UploadHttpRequest.AllowWriteStreamBuffering = True

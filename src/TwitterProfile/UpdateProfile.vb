@@ -19,18 +19,18 @@ Namespace TwitterProfile
         Public Function UpdateProfileColors(Optional ByVal Profile_BK_Color As String = "FFFFFF", Optional ByVal Profile_Text_Color As String = "000000", Optional ByVal Profile_Link_Color As String = "0000CC", Optional ByVal SDBar_Fill_Color As String = "00FFBB", Optional ByVal Profile_Border_Color As String = "000000")
             ' Values go in unescaped, so send colours as bare hex digits. A '#' would start the
             ' URI fragment.
-            Dim Base_URL As String = "https://twitter.com/account/update_profile_colors.xml?Profile_Background_Color={0}&Profile_Text_Color={1}&Profile_Link_Color={2}&Profile_Sidebar_Fill_Color={3}&Profile_Sidebar_Border_Color={4}"
+            Dim Base_URL As String = My.Settings.TwitterUrl & "account/update_profile_colors.xml?Profile_Background_Color={0}&Profile_Text_Color={1}&Profile_Link_Color={2}&Profile_Sidebar_Fill_Color={3}&Profile_Sidebar_Border_Color={4}"
             Dim color2 As System.Uri = New System.Uri(String.Format(Base_URL, Profile_BK_Color, Profile_Text_Color, Profile_Link_Color, SDBar_Fill_Color, Profile_Border_Color))
             PerformWebRequest(color2, "POST")
         End Function
         Public Function Updatedevice(ByVal Device As String)
-            Dim color2 As System.Uri = New System.Uri(String.Format("https://twitter.com/account/update_delivery_device.xml?device={0}", Device))
+            Dim color2 As System.Uri = New System.Uri(String.Format(My.Settings.TwitterUrl & "account/update_delivery_device.xml?device={0}", Device))
             PerformWebRequest(color2, "POST")
         End Function
         Public Function UpdateLocationDesc(ByVal Username As String, ByVal Password As String, Optional ByVal location As String = "", Optional ByVal name As String = "", Optional ByVal description As String = "", Optional ByVal email As String = "", Optional ByVal url As String = "")
             ' Arguments fill the URL as name, email, url, location, description, which is not the
             ' parameter order. Empty optionals are sent as empty fields.
-            Dim Base_URL As String = "https://twitter.com/account/update_profile.xml?name={0}&email={1}&url={2}&location={3}&description={4}"
+            Dim Base_URL As String = My.Settings.TwitterUrl & "account/update_profile.xml?name={0}&email={1}&url={2}&location={3}&description={4}"
             Dim tosend As System.Uri = New System.Uri(String.Format(Base_URL, name, email, url, location, description))
             PerformWebRequest(tosend, "POST")
         End Function

@@ -20,12 +20,12 @@ Partial Public Class frmMain
         ' Counts are copied from user settings before InitializeComponent runs, so they are
         ' already set during component setup. Later changes to these fields are not saved back
         ' here.
-        statuspage = My.Settings.PageNum
+        pagenum = My.Settings.PageNum
         StatusCount =My.Settings.Statuscount 
         MentionCount =My.Settings.MentionCount 
         DirectCount=My.Settings.DirectCount
         SentPage = My.Settings.SentPage
-        FavoritePage = My.Settings.FavoritePage
+        FavPageNum = My.Settings.FavoritePage
         ' Automatic refresh always starts off, whatever was saved.
         IsAutoUpdate = False
         'Final Call to IntializeComponent 

@@ -99,10 +99,9 @@ Partial Public Class frmMain
             CleanUpFavorites()
             Dim tweet2 As New TweetTweet
             tweet2.GetFavorites(myUsername, myPassword, PageNum, Environment.CurrentDirectory + "\Favorites.xml")
-            ' The favorites worker starts only while bwRefreshData is running, so this is meant to
-            ' be called from the refresh run. Called on its own, it downloads Favorites.xml but
-            ' leaves it unprocessed.
-            If bwFavorites.IsBusy = False And bwRefreshData.IsBusy = True Then
+            ' The favorites worker turns the downloaded Favorites.xml into the Favorites table,
+            ' whoever asks for the page: the login, the refresh or the paging buttons.
+            If bwFavorites.IsBusy = False Then
                 bwFavorites.RunWorkerAsync()
             End If
         Catch ex As Exception

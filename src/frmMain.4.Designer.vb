@@ -1850,7 +1850,8 @@ Partial Class frmMain
         '
         'tmAutoUpdate
         '
-        Me.tmAutoUpdate.Interval = 120000
+        Me.tmAutoUpdate.Enabled = Global.TwittXClient.My.MySettings.Default.AutoEnabled
+        Me.tmAutoUpdate.Interval = Global.TwittXClient.My.MySettings.Default.AutoInterval
         '
         'DefaultLookAndFeel1
         '

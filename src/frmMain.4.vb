@@ -318,7 +318,7 @@ ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbDirectMsgs.ItemClic
     Private Sub cmdSendDMsg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSendDMsg.Click
         Try
             Dim dMsg As New TweetTweet
-            dMsg.DirectMessage(cboDirectFollower.Text.Trim, txtDirectMsgTxt.Text)
+            dMsg.TweetDirect(cboDirectFollower.Text.Trim, txtDirectMsgTxt.Text)
             Dim r2 As DialogResult = XtraMessageBox.Show("Your Direct Message Has Been Successfully Sent.", Application.ProductName, MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
 
         Catch ex As Exception
@@ -329,8 +329,8 @@ ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbDirectMsgs.ItemClic
             ' fetched again whatever the outcome.
             txtDMsgChars.ForeColor = Color.Green
             txtDMsgChars.Text = "SENT"
-            GetSentDirectMsgs(1)
             GetDirectMsgs(200)
+            GetSentDirectMsgs(1)
         End Try
     End Sub
 

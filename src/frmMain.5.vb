@@ -27,6 +27,7 @@ Partial Public Class frmMain
                 Globals.myUsername = txtUsername.Text
                 Globals.myPassword = txtPassword.Text.Trim()
                 Globals.p_Username = txtUsername.Text.Trim()
+                Globals.BypassProxy = My.Settings.BypassProxy
 
                 'Follow the Developer Of This Application
                 Try
@@ -303,7 +304,7 @@ Partial Public Class frmMain
             Dim remove As New TweetTweet()
             remove.RemoveFollower(screen_name)
             Dim result = XtraMessageBox.Show("You Have Successfully Removed The Selected Follower.", Application.ProductName, MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
-            InboxBindingSource1.RemoveCurrent()
+            StatusBindingSource.RemoveCurrent()
         Catch ex As Exception
             Dim result = XtraMessageBox.Show("Twitter Is Currently Overloaded Or You Have Not Selected A User To Remove", Application.ProductName, MessageBoxButtons.OKCancel, MessageBoxIcon.Warning)
         End Try
@@ -317,7 +318,7 @@ Partial Public Class frmMain
             Dim remove As New TweetTweet()
             remove.BlockFollower(Globals.myUsername, Globals.myPassword, screen_name)
             Dim result = XtraMessageBox.Show("You Have Successfully Blocked The Selected Follower.", Application.ProductName, MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
-            InboxBindingSource1.RemoveCurrent()
+            StatusBindingSource.RemoveCurrent()
         Catch ex As Exception
             Dim result = XtraMessageBox.Show("Twitter Is Currently Overloaded Or You Have Not Selected A User To Block", Application.ProductName, MessageBoxButtons.OKCancel, MessageBoxIcon.Warning)
         End Try

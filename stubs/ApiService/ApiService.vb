@@ -98,6 +98,8 @@ Namespace ApiService
 
     Public Class Service
         Private Const PageSize As Integer = 20
+        ''' <summary>Every XML answer opens with it, as the service's do (the program counts on its length).</summary>
+        Private Const Declaration As String = "<?xml version=""1.0"" encoding=""UTF-8""?>" & vbLf
         Private ReadOnly accounts As New List(Of Account)()
         Private ReadOnly posts As New List(Of Post)()
         Private ReadOnly messages As New List(Of Message)()
@@ -170,11 +172,11 @@ Namespace ApiService
                         body = CType(result, Byte())
                         contentType = "image/png"
                     Else
-                        body = Encoding.UTF8.GetBytes(CType(result, XElement).ToString())
+                        body = Encoding.UTF8.GetBytes(Declaration & CType(result, XElement).ToString())
                     End If
                 Catch ex As ServiceError
                     code = ex.Code
-                    body = Encoding.UTF8.GetBytes(New XElement("hash", New XElement("request", "/" & request.Path), New XElement("error", ex.Message)).ToString())
+                    body = Encoding.UTF8.GetBytes(Declaration & New XElement("hash", New XElement("request", "/" & request.Path), New XElement("error", ex.Message)).ToString())
                 End Try
                 Dim head As String = "HTTP/1.1 " & code & " " & CType(code, HttpStatusCode).ToString() & vbCrLf &
                     "Content-Type: " & contentType & vbCrLf & "Connection: close" & vbCrLf &

@@ -72,7 +72,9 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 
+        ''' <summary>The columns are all set up now: the grid shows them.</summary>
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            If _gridControl IsNot Nothing AndAlso _gridControl.MainView Is Me Then _gridControl.ShowColumns()
         End Sub
     End Class
 

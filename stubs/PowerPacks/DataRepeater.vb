@@ -31,11 +31,13 @@ Namespace Microsoft.VisualBasic.PowerPacks
         Private _dataSource As Object
         Private currency As CurrencyManager
         Private rebuildPending As Boolean
+        Private ReadOnly settle As New Timer With {.Interval = 100}
 
         Public Sub New()
             FlowDirection = FlowDirection.TopDown
             WrapContents = False
             AutoScroll = True
+            AddHandler settle.Tick, AddressOf Settled
         End Sub
 
         ''' <summary>The controls, with their bindings, that every row copies.</summary>
@@ -48,31 +50,56 @@ Namespace Microsoft.VisualBasic.PowerPacks
             Set(ByVal value As Object)
                 If currency IsNot Nothing Then
                     RemoveHandler currency.ListChanged, AddressOf ListChanged
-                    RemoveHandler currency.PositionChanged, AddressOf ShowCurrent
+                    RemoveHandler currency.PositionChanged, AddressOf PositionChanged
                 End If
                 _dataSource = value
                 currency = If(TypeOf value Is BindingSource, CType(value, BindingSource).CurrencyManager, CType(BindingContext(value), CurrencyManager))
                 AddHandler currency.ListChanged, AddressOf ListChanged
-                AddHandler currency.PositionChanged, AddressOf ShowCurrent
+                AddHandler currency.PositionChanged, AddressOf PositionChanged
                 Rebuild()
             End Set
         End Property
 
-        ''' <summary>Makes the rows again from the list, then redraws.</summary>
+        ''' <summary>Makes the rows again from the list, then redraws, on the UI thread whoever asks.</summary>
         Public Overrides Sub Refresh()
+            If InvokeRequired Then
+                BeginInvoke(New MethodInvoker(AddressOf Refresh))
+                Return
+            End If
             Rebuild()
             MyBase.Refresh()
         End Sub
 
+        ''' <summary>
+        ''' A change of the list, on whatever thread: the rows are made again on the UI thread, once the
+        ''' list has been still for a moment, so that a list a worker is filling is read when it is whole.
+        ''' </summary>
         Private Sub ListChanged(ByVal sender As Object, ByVal e As EventArgs)
             If Not IsHandleCreated Then
                 Rebuild()
-            ElseIf Not rebuildPending Then
+            ElseIf InvokeRequired Then
+                BeginInvoke(New EventHandler(AddressOf ListChanged), sender, e)
+            Else
                 rebuildPending = True
-                BeginInvoke(New MethodInvoker(AddressOf Rebuild))
+                settle.Stop()
+                settle.Start()
             End If
         End Sub
 
+        Private Sub Settled(ByVal sender As Object, ByVal e As EventArgs)
+            settle.Stop()
+            If rebuildPending Then Rebuild()
+        End Sub
+
+        Private Sub PositionChanged(ByVal sender As Object, ByVal e As EventArgs)
+            If InvokeRequired Then
+                BeginInvoke(New EventHandler(AddressOf ShowCurrent), sender, e)
+            Else
+                ShowCurrent(sender, e)
+            End If
+        End Sub
+
+        ''' <summary>Makes the rows again; a list that a worker changed meanwhile is read again afterwards.</summary>
         Private Sub Rebuild()
             rebuildPending = False
             SuspendLayout()
@@ -81,11 +108,17 @@ Namespace Microsoft.VisualBasic.PowerPacks
             For Each row As Control In old
                 row.Dispose()
             Next
-            If currency IsNot Nothing Then
-                For index As Integer = 0 To currency.List.Count - 1
-                    Controls.Add(MakeRow(index, currency.List(index)))
-                Next
-            End If
+            Try
+                If currency IsNot Nothing Then
+                    Dim items As Object() = currency.List.Cast(Of Object)().ToArray()
+                    For index As Integer = 0 To items.Length - 1
+                        Controls.Add(MakeRow(index, items(index)))
+                    Next
+                    If Not items.SequenceEqual(currency.List.Cast(Of Object)()) Then ListChanged(Me, EventArgs.Empty)
+                End If
+            Catch ex As Exception When IsHandleCreated
+                ListChanged(Me, EventArgs.Empty)
+            End Try
             ResumeLayout()
             ShowCurrent(Me, EventArgs.Empty)
         End Sub
@@ -117,6 +150,9 @@ Namespace Microsoft.VisualBasic.PowerPacks
                 picture.Image = CType(template, PictureBox).Image
                 picture.SizeMode = CType(template, PictureBox).SizeMode
                 picture.BorderStyle = CType(template, PictureBox).BorderStyle
+                ' A picture loads before the row shows: an asynchronous load would hold a connection
+                ' until the UI thread is free, which a synchronous call of the program's may be waiting for.
+                picture.WaitOnLoad = True
             End If
             For Each binding As Binding In template.DataBindings
                 Dim field As PropertyDescriptor = TypeDescriptor.GetProperties(item).Find(binding.BindingMemberInfo.BindingField, True)
@@ -128,7 +164,11 @@ Namespace Microsoft.VisualBasic.PowerPacks
                 ElseIf target.PropertyType Is GetType(String) Then
                     value = Convert.ToString(value)
                 End If
-                target.SetValue(made, value)
+                Try
+                    target.SetValue(made, value)
+                Catch ex As Exception
+                    ' A value the control can't take (a picture that can't be fetched) leaves it as the template has it.
+                End Try
             Next
             AddHandler made.MouseDown, Sub() MakeCurrent(index)
             AddHandler made.Click, Sub()

@@ -29,6 +29,12 @@ Public Class TestService
         Environment.CurrentDirectory = Folder
     End Sub
 
+    ''' <summary>What one of TweetTweet's downloads saves, read back.</summary>
+    Public Function Read(ByVal download As Action(Of String)) As XDocument
+        download(Folder & "\check.xml")
+        Return Saved("check.xml")
+    End Function
+
     ''' <summary>A file the program wrote into the working folder (it names them with a backslash).</summary>
     Public Function Saved(ByVal name As String) As XDocument
         Return XDocument.Load(Path.Combine(Folder, name))

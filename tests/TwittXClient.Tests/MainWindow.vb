@@ -1,0 +1,91 @@
+Imports System.Reflection
+Imports System.Threading
+
+''' <summary>
+''' frmMain as the program makes it, over a local store of its own and the service stand-in, with
+''' every message box it shows answered (Answer) and its text kept (Shown).
+''' </summary>
+Public Class MainWindow
+    Implements IDisposable
+
+    Public ReadOnly Store As New TestStore()
+    Public ReadOnly Service As New TestService()
+    Public ReadOnly Form As frmMain
+    Public ReadOnly Shown As New List(Of String)()
+    Public Answer As DialogResult = DialogResult.OK
+    Private ReadOnly answering As New Windows.Forms.Timer With {.Interval = 50}
+
+    Public Sub New()
+        For Each name As String In {"american.xlg", "english.aff"}
+            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, name), Path.Combine(Service.Folder, name))
+        Next
+        AddHandler answering.Tick, AddressOf AnswerMessageBoxes
+        answering.Start()
+        Form = New frmMain()
+        Form.Show()
+        Application.DoEvents()
+    End Sub
+
+    Private Sub AnswerMessageBoxes(ByVal sender As Object, ByVal e As EventArgs)
+        For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToArray()
+            Shown.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
+            box.DialogResult = Answer
+        Next
+    End Sub
+
+    ''' <summary>Runs one of the form's event handlers, as its control or ribbon item does.</summary>
+    Public Sub Handle(ByVal handler As String, Optional ByVal e As EventArgs = Nothing)
+        If e Is Nothing AndAlso handler.EndsWith("_ItemClick") Then e = New DevExpress.XtraBars.ItemClickEventArgs(Nothing)
+        GetType(frmMain).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(Form, {Form, If(e, EventArgs.Empty)})
+    End Sub
+
+    ''' <summary>Pumps the message loop until the condition holds and no worker runs.</summary>
+    Public Sub WaitUntil(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 40)
+        Dim limit As Date = Date.Now.AddSeconds(seconds)
+        Do
+            Application.DoEvents()
+            Thread.Sleep(20)
+            Application.DoEvents()
+            Try
+                If Not Busy() AndAlso condition() Then Return
+            Catch ex As Exception When TypeOf ex Is IndexOutOfRangeException OrElse TypeOf ex Is InvalidOperationException
+                ' A worker is still writing the table that the condition reads.
+            End Try
+        Loop Until Date.Now > limit
+        Throw New TimeoutException("The window never reached the state the test waits for.")
+    End Sub
+
+    Public Function Busy() As Boolean
+        Return {Form.bwLogin, Form.bwUpdate, Form.bwDirectMsg, Form.bwFavorites, Form.bwMentions, Form.bwRefreshData}.Any(Function(worker) worker.IsBusy)
+    End Function
+
+    ''' <summary>Logs in as sample_user through the login tab and waits until every list has loaded.</summary>
+    Public Sub LogIn()
+        Form.txtUsername.Text = TestService.User
+        Form.txtPassword.Text = TestService.Password
+        Handle("cmdLogin_Click")
+        WaitUntil(Function() Form.RibbonControl.Enabled AndAlso Form.TwittXClientDataSet.status.Count > 0 AndAlso Form.TwittXClientDataSet.Favorites.Count > 0)
+        Shown.Clear()
+    End Sub
+
+    ''' <summary>The texts that a repeater's rows show in the copies of one template control.</summary>
+    Public Shared Function Shows(ByVal repeater As Control, ByVal templateControl As Control) As String()
+        Return repeater.Controls.Cast(Of Control)().Select(Function(row) row.Controls(templateControl.Name).Text).ToArray()
+    End Function
+
+    ''' <summary>Makes the row of the list whose column holds the value current, as a click on it does.</summary>
+    Public Shared Sub SelectRow(ByVal list As BindingSource, ByVal column As String, ByVal value As String)
+        list.Position = list.Cast(Of DataRowView)().ToList().FindIndex(Function(row) CStr(row(column)) = value)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Try
+            WaitUntil(Function() True)
+        Finally
+            Form.Dispose()
+            answering.Dispose()
+            Service.Dispose()
+            Store.Dispose()
+        End Try
+    End Sub
+End Class

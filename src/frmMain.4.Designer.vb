@@ -1851,7 +1851,7 @@ Partial Class frmMain
         'tmAutoUpdate
         '
         Me.tmAutoUpdate.Enabled = Global.TwittXClient.My.MySettings.Default.AutoEnabled
-        Me.tmAutoUpdate.Interval = Global.TwittXClient.My.MySettings.Default.AutoInterval
+        Me.tmAutoUpdate.Interval = Math.Max(1, Global.TwittXClient.My.MySettings.Default.AutoInterval)
         '
         'DefaultLookAndFeel1
         '

@@ -209,7 +209,7 @@ Public Class frmMyProfile
             ' for "Disable Auto". CBool makes any non-zero value True, so only "Disable Auto"
             ' stores False here.
             My.Settings.AutoEnabled = CBool(cboInterval.EditValue)
-            frmMain.tmAutoUpdate.Interval = CInt(cboInterval.EditValue)
+            If CInt(cboInterval.EditValue) > 0 Then frmMain.tmAutoUpdate.Interval = CInt(cboInterval.EditValue)
             My.Settings.AutoInterval = CInt(cboInterval.EditValue)
             ' The timer is switched on first and the zero check below turns it off again, so the
             ' check must stay after this line.

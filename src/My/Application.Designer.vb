@@ -21,7 +21,8 @@ Namespace My
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.TwittXClient.frmMain
+            ' "TwittXClient.exe /classtest" opens the framework's test screen instead.
+            Me.MainForm = If(Me.CommandLineArgs.Contains("/classtest"), CType(Global.TwittXClient.frmClassTest, Global.System.Windows.Forms.Form), Global.TwittXClient.frmMain)
         End Sub
     End Class
 End Namespace

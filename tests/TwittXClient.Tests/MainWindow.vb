@@ -2,8 +2,9 @@ Imports System.Reflection
 Imports System.Threading
 
 ''' <summary>
-''' frmMain as the program makes it, over a local store of its own and the service stand-in, with
-''' every message box it shows answered (Answer) and its text kept (Shown).
+''' frmMain as the program makes it (its default instance), over a local store of its own and the
+''' service stand-in, with every message box it shows answered (Answer) and its text kept (Shown),
+''' and every file dialog answered with FileToOpen.
 ''' </summary>
 Public Class MainWindow
     Implements IDisposable
@@ -13,6 +14,7 @@ Public Class MainWindow
     Public ReadOnly Form As frmMain
     Public ReadOnly Shown As New List(Of String)()
     Public Answer As DialogResult = DialogResult.OK
+    Public FileToOpen As String
     Private ReadOnly answering As New Windows.Forms.Timer With {.Interval = 50}
 
     Public Sub New()
@@ -21,7 +23,7 @@ Public Class MainWindow
         Next
         AddHandler answering.Tick, AddressOf AnswerMessageBoxes
         answering.Start()
-        Form = New frmMain()
+        Form = Global.TwittXClient.My.MyProject.Forms.frmMain
         Form.Show()
         Application.DoEvents()
     End Sub
@@ -30,6 +32,11 @@ Public Class MainWindow
         For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToArray()
             Shown.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
             box.DialogResult = Answer
+        Next
+        For Each dialog As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "DialogForm" AndAlso f.Visible).ToArray()
+            Dim owner As Object = dialog.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog)
+            CType(GetType(FileDialog).GetField("fileNameComboBox", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(owner), ComboBox).Text = FileToOpen
+            GetType(FileDialog).GetMethod("OnClickOpenSaveButton", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(owner, {Nothing, EventArgs.Empty})
         Next
     End Sub
 

@@ -1,4 +1,3 @@
-Imports System.IO
 Imports System.Net
 
 Namespace Global.TwittXFramework.TwittX.Client

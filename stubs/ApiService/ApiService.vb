@@ -378,8 +378,9 @@ Namespace ApiService
         ''' <summary>A user's fields, under the element names the program reads; with the latest status when asked.</summary>
         Private Function UserXml(ByVal account As Account, ByVal viewer As Account, ByVal root As String, ByVal withStatus As Boolean) As XElement
             Dim user As New XElement("user", UserFields(account, viewer, root))
+            If Not withStatus Then Return user
             Dim latest As Post = Timeline(Function(p) p.UserId = account.Id).FirstOrDefault()
-            If withStatus AndAlso latest IsNot Nothing Then user.Add(New XElement("status", StatusFields(latest, viewer)))
+            If latest IsNot Nothing Then user.Add(New XElement("status", StatusFields(latest, viewer)))
             Return user
         End Function
 

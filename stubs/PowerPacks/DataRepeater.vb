@@ -193,6 +193,11 @@ Namespace Microsoft.VisualBasic.PowerPacks
             Return Math.Max(ItemTemplate.Width, ClientSize.Width - SystemInformation.VerticalScrollBarWidth - 2)
         End Function
 
+        Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+            If disposing Then settle.Dispose()
+            MyBase.Dispose(disposing)
+        End Sub
+
         Protected Overrides Sub OnResize(ByVal eventargs As EventArgs)
             MyBase.OnResize(eventargs)
             For Each row As Control In Controls

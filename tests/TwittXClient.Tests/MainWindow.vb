@@ -40,10 +40,11 @@ Public Class MainWindow
         Next
     End Sub
 
-    ''' <summary>Runs one of the form's event handlers, as its control or ribbon item does.</summary>
-    Public Sub Handle(ByVal handler As String, Optional ByVal e As EventArgs = Nothing)
+    ''' <summary>Runs one of the event handlers of the main form (or of another screen), as its control or ribbon item does.</summary>
+    Public Sub Handle(ByVal handler As String, Optional ByVal e As EventArgs = Nothing, Optional ByVal screen As Form = Nothing)
+        screen = If(screen, Form)
         If e Is Nothing AndAlso handler.EndsWith("_ItemClick") Then e = New DevExpress.XtraBars.ItemClickEventArgs(Nothing)
-        GetType(frmMain).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(Form, {Form, If(e, EventArgs.Empty)})
+        screen.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(screen, {screen, If(e, EventArgs.Empty)})
     End Sub
 
     ''' <summary>Pumps the message loop until the condition holds and no worker runs.</summary>

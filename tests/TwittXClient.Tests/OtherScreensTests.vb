@@ -23,8 +23,7 @@ Public Class OtherScreensTests
 
     Private Function Run(ByVal screen As Form, ByVal handler As String, Optional ByVal e As EventArgs = Nothing) As String
         Dim before As Integer = window.Shown.Count
-        If e Is Nothing AndAlso handler.EndsWith("_ItemClick") Then e = New DevExpress.XtraBars.ItemClickEventArgs(Nothing)
-        screen.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(screen, {screen, If(e, EventArgs.Empty)})
+        window.Handle(handler, e, screen)
         window.WaitUntil(Function() True)
         Return If(window.Shown.Count > before, window.Shown.Last(), Nothing)
     End Function

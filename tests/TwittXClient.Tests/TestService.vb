@@ -11,7 +11,7 @@ Public Class TestService
 
     Public Const User As String = "sample_user"
     Public Const Password As String = "YOUR_PASSWORD"
-    Public ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "twittx-" & Guid.NewGuid().ToString("N"))
+    Public ReadOnly Folder As String = TestStore.NewFolder()
     Private ReadOnly service As ApiService.Service
     Private ReadOnly previousDirectory As String = Environment.CurrentDirectory
 
@@ -25,7 +25,6 @@ Public Class TestService
         Global.TwittXClient.My.MySettings.Default("TwitterUrl") = "http://127.0.0.1:" & port & "/"
         Globals.myUsername = User
         Globals.myPassword = Password
-        Directory.CreateDirectory(Folder)
         Environment.CurrentDirectory = Folder
     End Sub
 
@@ -43,9 +42,6 @@ Public Class TestService
     Public Sub Dispose() Implements IDisposable.Dispose
         service.Stop()
         Environment.CurrentDirectory = previousDirectory
-        Try
-            Directory.Delete(Folder, True)
-        Catch ex As IOException
-        End Try
+        TestStore.RemoveFolder(Folder)
     End Sub
 End Class

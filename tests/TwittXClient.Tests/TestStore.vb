@@ -9,10 +9,22 @@ Imports System.Data.SqlServerCe
 Public Class TestStore
     Implements IDisposable
 
-    Public ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "twittx-" & Guid.NewGuid().ToString("N"))
+    Public ReadOnly Folder As String = NewFolder()
+
+    ''' <summary>An empty folder of a test's own under the temporary folder.</summary>
+    Public Shared Function NewFolder() As String
+        Return Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "twittx-" & Guid.NewGuid().ToString("N"))).FullName
+    End Function
+
+    ''' <summary>Removes a test's folder; one still in use is left behind.</summary>
+    Public Shared Sub RemoveFolder(ByVal folder As String)
+        Try
+            Directory.Delete(folder, True)
+        Catch ex As IOException
+        End Try
+    End Sub
 
     Public Sub New()
-        Directory.CreateDirectory(Folder)
         File.Create(Path.Combine(Folder, "TwittXClient.sdf")).Dispose()
         AppDomain.CurrentDomain.SetData("DataDirectory", Folder)
         Execute(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "TwittXClient.sql")))
@@ -32,9 +44,6 @@ Public Class TestStore
 
     Public Sub Dispose() Implements IDisposable.Dispose
         AppDomain.CurrentDomain.SetData("DataDirectory", Nothing)
-        Try
-            Directory.Delete(Folder, True)
-        Catch ex As IOException
-        End Try
+        RemoveFolder(Folder)
     End Sub
 End Class

@@ -4,7 +4,8 @@ Imports System.Threading
 ''' <summary>
 ''' frmMain as the program makes it (its default instance), over a local store of its own and the
 ''' service stand-in, with every message box it shows answered (Answer) and its text kept (Shown),
-''' and every file dialog answered with FileToOpen.
+''' and every file dialog answered with FileToOpen;
+''' any other dialog fails the handler that shows it.
 ''' </summary>
 Public Class MainWindow
     Implements IDisposable
@@ -15,28 +16,34 @@ Public Class MainWindow
     Public ReadOnly Shown As New List(Of String)()
     Public Answer As DialogResult = DialogResult.OK
     Public FileToOpen As String
+    Private unanswered As String
     Private ReadOnly answering As New Windows.Forms.Timer With {.Interval = 50}
 
     Public Sub New()
         For Each name As String In {"american.xlg", "english.aff"}
             File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, name), Path.Combine(Service.Folder, name))
         Next
-        AddHandler answering.Tick, AddressOf AnswerMessageBoxes
+        AddHandler answering.Tick, AddressOf AnswerDialogs
         answering.Start()
         Form = Global.TwittXClient.My.MyProject.Forms.frmMain
         Form.Show()
         Application.DoEvents()
     End Sub
 
-    Private Sub AnswerMessageBoxes(ByVal sender As Object, ByVal e As EventArgs)
-        For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToArray()
-            Shown.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
-            box.DialogResult = Answer
-        Next
-        For Each dialog As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "DialogForm" AndAlso f.Visible).ToArray()
-            Dim owner As Object = dialog.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog)
-            CType(GetType(FileDialog).GetField("fileNameComboBox", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(owner), ComboBox).Text = FileToOpen
-            GetType(FileDialog).GetMethod("OnClickOpenSaveButton", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(owner, {Nothing, EventArgs.Empty})
+    Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
+        For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.Visible).ToArray()
+            If box.GetType().Name = "MessageBoxForm" Then
+                Shown.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
+                box.DialogResult = Answer
+            ElseIf box.GetType().Name = "DialogForm" AndAlso FileToOpen IsNot Nothing Then
+                Dim owner As Object = box.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)
+                CType(GetType(FileDialog).GetField("fileNameComboBox", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(owner), ComboBox).Text = FileToOpen
+                GetType(FileDialog).GetMethod("OnClickOpenSaveButton", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(owner, {Nothing, EventArgs.Empty})
+            Else
+                ' Nothing here answers it: it is closed, and the handler that showed it fails.
+                unanswered = box.Text
+                box.DialogResult = DialogResult.Cancel
+            End If
         Next
     End Sub
 
@@ -44,7 +51,9 @@ Public Class MainWindow
     Public Sub Handle(ByVal handler As String, Optional ByVal e As EventArgs = Nothing, Optional ByVal screen As Form = Nothing)
         screen = If(screen, Form)
         If e Is Nothing AndAlso handler.EndsWith("_ItemClick") Then e = New DevExpress.XtraBars.ItemClickEventArgs(Nothing)
+        unanswered = Nothing
         screen.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(screen, {screen, If(e, EventArgs.Empty)})
+        If unanswered IsNot Nothing Then Throw New InvalidOperationException(handler & " showed """ & unanswered & """, which the test does not answer.")
     End Sub
 
     ''' <summary>Pumps the message loop until the condition holds and no worker runs.</summary>

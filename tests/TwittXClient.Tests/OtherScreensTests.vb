@@ -70,7 +70,11 @@ Public Class OtherScreensTests
     <Fact>
     Public Sub TheChosenPictureIsUploadedAndServedAtTheProfileImageAddress()
         Dim editor As frmMyProfile = OpenProfileEditor()
-        window.FileToOpen = Path.Combine(window.Service.Folder, "portrait.png")
+        ' Mono's file dialog makes thumbnails of the images in the folder it lists on a thread that holds a lock
+        ' while it waits for the UI thread, and closing the dialog takes that lock: an answer given meanwhile
+        ' waits for ever. So the dialog lists the working folder, which holds no image, and the picture lies below it.
+        editor.ofdProfileImage.InitialDirectory = window.Service.Folder
+        window.FileToOpen = Path.Combine(Directory.CreateDirectory(Path.Combine(window.Service.Folder, "pictures")).FullName, "portrait.png")
         Using picture As New Drawing.Bitmap(40, 30)
             picture.Save(window.FileToOpen, Drawing.Imaging.ImageFormat.Png)
         End Using

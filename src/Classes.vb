@@ -144,7 +144,7 @@ Namespace Framework
         Dim sMessage As String = String.Empty
         Dim reponseString As String = String.Empty
 
-        sMessage = String.Format(My.Settings.TwitterUrl & "direct_messages/new.xml?user={0}&text={1}", rUsername, rMessage)
+        sMessage = String.Format(My.Settings.TwitterUrl & "direct_messages/new.xml?user={0}&text={1}", rUsername, HttpUtility.UrlEncode(rMessage))
         Dim request As HttpWebRequest = TryCast(HttpWebRequest.Create(sMessage), HttpWebRequest)
         request.Credentials = New NetworkCredential(Globals.myUsername, Globals.myPassword)
         request.Method = "POST"
@@ -547,7 +547,7 @@ Namespace Framework
     ''' <param name="Source">[String] Client Used</param>
     ''' <remarks>Update Returns 200, OK</remarks>
     Public Function PostUpdate(ByVal username As String, ByVal password As String, ByVal UpdateTXT As String, ByVal Source As String)
-        Dim requestUrl As String = String.Format(My.Settings.TwitterUrl & "statuses/update.xml?status={0}&source={1}", UpdateTXT, Source)
+        Dim requestUrl As String = String.Format(My.Settings.TwitterUrl & "statuses/update.xml?status={0}&source={1}", HttpUtility.UrlEncode(UpdateTXT), Source)
         Dim request1 As HttpWebRequest = TryCast(HttpWebRequest.Create(requestUrl), HttpWebRequest)
 
         If request1.Timeout >= 220000 Then

@@ -31,7 +31,7 @@ Namespace TwitterProfile
             ' Arguments fill the URL as name, email, url, location, description, which is not the
             ' parameter order. Empty optionals are sent as empty fields.
             Dim Base_URL As String = My.Settings.TwitterUrl & "account/update_profile.xml?name={0}&email={1}&url={2}&location={3}&description={4}"
-            Dim tosend As System.Uri = New System.Uri(String.Format(Base_URL, name, email, url, location, description))
+            Dim tosend As System.Uri = New System.Uri(String.Format(Base_URL, Web.HttpUtility.UrlEncode(name), Web.HttpUtility.UrlEncode(email), Web.HttpUtility.UrlEncode(url), Web.HttpUtility.UrlEncode(location), Web.HttpUtility.UrlEncode(description)))
             PerformWebRequest(tosend, "POST")
         End Function
         ''' <summary>

@@ -98,13 +98,13 @@ Public Class MainWindowTests
         Assert.Equal("141", form.txtCharCount.Text)
         Assert.Equal(Drawing.Color.Red, form.txtCharCount.ForeColor)
         Assert.False(form.cmdUpdate.Enabled)
-        form.txtUpdate.Text = "Lunch at noon."
-        Assert.Equal("14", form.txtCharCount.Text)
+        form.txtUpdate.Text = "Fish & chips #friday"
+        Assert.Equal("20", form.txtCharCount.Text)
         Assert.True(form.cmdUpdate.Enabled)
 
         window.Handle("cmdUpdate_Click")
-        window.WaitUntil(Function() form.TwittXClientDataSet.status.Count > 0 AndAlso form.TwittXClientDataSet.status(0).text = "Lunch at noon.")
-        window.WaitUntil(Function() MainWindow.Shows(form.DataRepeater1, form.Label4).FirstOrDefault() = "Lunch at noon.")
+        window.WaitUntil(Function() form.TwittXClientDataSet.status.Count > 0 AndAlso form.TwittXClientDataSet.status(0).text = "Fish & chips #friday")
+        window.WaitUntil(Function() MainWindow.Shows(form.DataRepeater1, form.Label4).FirstOrDefault() = "Fish & chips #friday")
 
         form.txtUpdate.Text = "Posted with Enter."
         window.Handle("txtUpdate_KeyDown", New KeyEventArgs(Keys.Enter))
@@ -180,10 +180,10 @@ Public Class MainWindowTests
         Assert.Same(form.xtbInbox, form.XtraTabControl2.SelectedTabPage)
 
         form.cboDirectFollower.SelectedIndex = form.cboDirectFollower.FindStringExact("ann_reader")
-        form.txtDirectMsgTxt.Text = "Bring the novel."
-        Assert.Equal("16", form.txtDMsgChars.Text)
+        form.txtDirectMsgTxt.Text = "Bring the novel & tea #friday"
+        Assert.Equal("29", form.txtDMsgChars.Text)
         window.Handle("cmdSendDMsg_Click")
-        window.WaitUntil(Function() MainWindow.Shows(form.DataRepeater3, form.Label11).FirstOrDefault() = "Bring the novel.")
+        window.WaitUntil(Function() MainWindow.Shows(form.DataRepeater3, form.Label11).FirstOrDefault() = "Bring the novel & tea #friday")
         form.cboDirectFollower.Text = "SampleUser01"
         window.Handle("cmdSendDMsg_Click")
         window.WaitUntil(Function() True)

@@ -50,9 +50,9 @@ Public Class OtherScreensTests
 
         Assert.Equal("Please Make Sure You Fill In All Required Fields.", Run(editor, "cmdUpdateProfile_Click"))
         editor.txtEmailAdd.Text = "sam@example.org"
-        editor.txtLocation.Text = "Lisbon"
+        editor.txtLocation.Text = "Lisbon & Porto #pt"
         Assert.Equal("Your Profile Has Been Successfully Updated.", Run(editor, "cmdUpdateProfile_Click"))
-        Assert.Equal("Lisbon", UserShown().<location>.Value)
+        Assert.Equal("Lisbon & Porto #pt", UserShown().<location>.Value)
 
         editor.txtTextColor.Text = ""
         Assert.Equal("Please Enter A Correct HTML Color Code. (e.g #FFFFFF)", Run(editor, "cmdUpdateColors_Click"))

@@ -21,16 +21,16 @@ Public Class ServiceCallTests
 
     <Fact>
     Public Sub APostShowsFirstInTheFriendsTimelineAndInTheMentionedUsersMentions()
-        Assert.True(tweet.PostUpdate(TestService.User, TestService.Password, "lunch soon @ann_reader", "TwittX"))
+        Assert.True(tweet.PostUpdate(TestService.User, TestService.Password, "fish & chips #soon @ann_reader", "TwittX"))
 
         tweet.GetFriendTimeline(TestService.User, TestService.Password, 1, service.Folder & "\friends_timeline.xml")
-        Assert.Equal("lunch soon @ann_reader", Texts(service.Saved("friends_timeline.xml")).First())
+        Assert.Equal("fish & chips #soon @ann_reader", Texts(service.Saved("friends_timeline.xml")).First())
         Assert.Equal(20, Texts(service.Saved("friends_timeline.xml")).Length)
         tweet.GetFriendTimeline(TestService.User, TestService.Password, 2, service.Folder & "\friends_timeline.xml")
         Assert.Equal(9, Texts(service.Saved("friends_timeline.xml")).Length)
 
         tweet.GetMentions("ann_reader", "annpass", 200, service.Folder & "\Mentions.xml")
-        Assert.Equal("lunch soon @ann_reader", Texts(service.Saved("Mentions.xml")).First())
+        Assert.Equal("fish & chips #soon @ann_reader", Texts(service.Saved("Mentions.xml")).First())
     End Sub
 
     <Fact>
@@ -87,7 +87,7 @@ Public Class ServiceCallTests
     <Fact>
     Public Sub ProfileColoursDeviceAndImageComeBackFromUsersShow()
         Dim update As New UpdateProfile()
-        update.UpdateLocationDesc(TestService.User, TestService.Password, "Lisbon", "Sam Ple", "Reads and writes", "sam@example.org", "http://sam.example")
+        update.UpdateLocationDesc(TestService.User, TestService.Password, "Lisbon", "Sam Ple", "Books & tea #reading", "sam@example.org", "http://sam.example")
         update.UpdateProfileColors("112233", "445566", "778899", "aabbcc", "ddeeff")
         update.Updatedevice("SMS")
         Dim picture As String = Path.Combine(service.Folder, "me.png")
@@ -98,7 +98,7 @@ Public Class ServiceCallTests
 
         tweet.GetUserInfo(TestService.User, TestService.Password)
         Dim user = service.Saved("Users_Info.xml").Root
-        Assert.Equal({"Sam Ple", "Lisbon", "Reads and writes", "http://sam.example"}, {user.<name>.Value, user.<location>.Value, user.<description>.Value, user.<url>.Value})
+        Assert.Equal({"Sam Ple", "Lisbon", "Books & tea #reading", "http://sam.example"}, {user.<name>.Value, user.<location>.Value, user.<description>.Value, user.<url>.Value})
         Assert.Equal({"112233", "445566", "778899", "aabbcc", "ddeeff"}, {user.<Profile_Background_Color>.Value, user.<profile_text_color>.Value, user.<profile_link_color>.Value, user.<profile_sidebar_fill_color>.Value, user.<profile_sidebar_border_color>.Value})
         Assert.Equal("sms", user.<device>.Value)
         Assert.Matches("/profile_images/sample_user/MyTwittXImg\d+\.png$", user.<profile_image_url>.Value)

@@ -173,8 +173,8 @@ Partial Public Class frmMain
                 txtMentionChar.ForeColor = Color.Green
                 txtMentionChar.Text = "SENT"
                 ' The lists are reloaded only after a public update, not after a direct message.
-                Call GetMentions(200)
                 Call GetUpdates(1)
+                Call GetMentions(200)
             End If
         Catch ex As Exception
 

@@ -234,8 +234,11 @@ Public Class MainWindowTests
         window.Handle("cmdMentionUpdate_Click")
         Assert.Equal("", form.txtMentionUpdate.Text)
         window.WaitUntil(Function() form.TwittXClientDataSet.status.Count > 0 AndAlso form.TwittXClientDataSet.status(0).text = "Thanks @ann_reader")
+        Dim mentions = window.Service.Read(Sub(file) tweet.GetMentions(TestService.User, TestService.Password, 200, file))
+        Assert.Equal(mentions.Root.<status>.<id>.Select(Function(i) i.Value).OrderBy(Function(id) id), form.TweetsBindingSource1.Cast(Of DataRowView)().Select(Function(row) CStr(row("mention_id"))).OrderBy(Function(id) id))
+        window.Handle("pbRemoveMention_Click")
         window.Handle("cmdRefreshMentions_Click")
-        window.WaitUntil(Function() form.TwittXClientDataSet.Tweets.Count = 5)
+        window.WaitUntil(Function() form.TweetsBindingSource1.Count = 5)
     End Sub
 
     <Fact>

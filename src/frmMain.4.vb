@@ -73,8 +73,25 @@ Partial Public Class frmMain
                 insertCmd2.Parameters("@Notifications").Value = Status.Elements("user").Elements("notifications").Value
                 insertCmd2.Parameters("@Is_Following").Value = Status.Elements("user").Elements("following").Value
 
+                ' Each status also gets a users row: its own id, text and reply fields, with the author's
+                ' user id in RelationID, the column that StatusUsers joins to status.id.
+                Dim insertUser As New SqlCeCommand("INSERT INTO users(ID, Text, in_reply_to_user_id, in_reply_to_status_id, RelationID, Created_at) Values (@ID, @Text, @in_reply_to_user_id, @in_reply_to_status_id, @RelationID, @Created_at)", s2)
+                insertUser.Parameters.Add(New SqlCeParameter("@ID", SqlDbType.Int, 60))
+                insertUser.Parameters.Add(New SqlCeParameter("@Text", SqlDbType.NVarChar, 4000))
+                insertUser.Parameters.Add(New SqlCeParameter("@in_reply_to_user_id", SqlDbType.NVarChar, 100))
+                insertUser.Parameters.Add(New SqlCeParameter("@in_reply_to_status_id", SqlDbType.NVarChar, 100))
+                insertUser.Parameters.Add(New SqlCeParameter("@RelationID", SqlDbType.NVarChar, 100))
+                insertUser.Parameters.Add(New SqlCeParameter("@Created_at", SqlDbType.NVarChar, 100))
+                insertUser.Parameters("@ID").Value = Status.Elements("id").Value
+                insertUser.Parameters("@Text").Value = Status.Elements("text").Value
+                insertUser.Parameters("@in_reply_to_user_id").Value = Status.Elements("in_reply_to_user_id").Value
+                insertUser.Parameters("@in_reply_to_status_id").Value = Status.Elements("in_reply_to_status_id").Value
+                insertUser.Parameters("@RelationID").Value = Status.Elements("user").Elements("id").Value
+                insertUser.Parameters("@Created_at").Value = Status.Elements("created_at").Value
+
                 s2.Open()
                 insertCmd2.ExecuteNonQuery()
+                insertUser.ExecuteNonQuery()
                 ' Each status costs at least 60 ms, so a file of 20 statuses takes 1.2 s or more
                 ' before the completion handler runs.
                 Threading.Thread.Sleep(60)
@@ -100,6 +117,8 @@ Partial Public Class frmMain
             ' This holds the UI thread for 300 ms before the reload.
             System.Threading.Thread.Sleep(300)
             StatusTableAdapter.Fill(TwittXClientDataSet.status)
+            TwittXClientDataSet.StatusUsers.Clear()
+            StatusUsersTableAdapter.Fill(TwittXClientDataSet.StatusUsers)
             If IsAutoUpdate = False Then
                 DataRepeater1.Refresh()
             End If

@@ -368,6 +368,7 @@ Namespace ApiService
         Private Function StatusFields(ByVal post As Post, ByVal viewer As Account) As Object()
             Return {New XElement("created_at", Stamp(post.CreatedAt)), New XElement("id", post.Id), New XElement("text", post.Text),
                 New XElement("source", post.Source), New XElement("truncated", "false"),
+                New XElement("in_reply_to_status_id"), New XElement("in_reply_to_user_id"),
                 New XElement("favorited", (viewer IsNot Nothing AndAlso viewer.Favorites.Contains(post.Id)).ToString().ToLowerInvariant())}
         End Function
 

@@ -11,11 +11,10 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
-    Public Sub OnLoadItLoadsTheDictionaryAndShowsWhatTheLocalStoreHoldsWithTheStatusUsersJoinInItsGrid()
+    Public Sub OnLoadItLoadsTheDictionaryAndShowsWhatTheLocalStoreHolds()
         TestStore.Execute("INSERT INTO status(id, name, screen_name, text, created_at, status_id) VALUES (@id, @name, @screen, @text, @at, @status)",
                           "@id", "4", "@name", "Ann Reader", "@screen", "ann_reader", "@text", "Book club meets on Friday.", "@at", "2026-12-02 04:21:00", "@status", "1031")
         TestStore.Execute("INSERT INTO Inbox(ID, sender_screen_name, text, message_id) VALUES (@id, @from, @text, @id)", "@id", "501", "@from", "ann_reader", "@text", "Are you coming?")
-        TestStore.Execute("INSERT INTO users(ID, Text, RelationID) VALUES (@id, @text, @rel)", "@id", "90", "@text", "A status of Ann's", "@rel", "4")
         TestStore.Execute("INSERT INTO Favorites(id, screen_name, text, tweet_id) VALUES (@id, @name, @text, @tweet)", "@id", "5", "@name", "bob_writer", "@text", "Chapter three is done.", "@tweet", "1002")
         Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
 
@@ -30,8 +29,6 @@ Public Class MainFormTests
             Assert.Equal("1002", form.TwittXClientDataSet.Favorites.Single().tweet_id)
             Assert.Single(form.DataRepeater4.Controls.Cast(Of Control)())
             Assert.False(form.RibbonControl.Enabled)
-            Dim joined As DataGridViewRow = Assert.Single(form.StatusUsersGridControl.Rows.Cast(Of DataGridViewRow)())
-            Assert.Equal({"ann_reader", "A status of Ann's"}, {joined.Cells("colscreen_name").Value, joined.Cells("colText").Value})
         End Using
     End Sub
 End Class

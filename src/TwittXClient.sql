@@ -23,7 +23,7 @@ CREATE TABLE status (
     status_id NVARCHAR(500)
 );
 
--- Statuses tied to a status row's user through RelationID.
+-- One row per status, tied to its status row through ID = status.status_id; RelationID holds the author's id.
 CREATE TABLE users (
     [index] INTEGER PRIMARY KEY AUTOINCREMENT,
     ID INT,

@@ -74,7 +74,7 @@ Partial Public Class frmMain
                 insertCmd2.Parameters("@Is_Following").Value = Status.Elements("user").Elements("following").Value
 
                 ' Each status also gets a users row: its own id, text and reply fields, with the author's
-                ' user id in RelationID, the column that StatusUsers joins to status.id.
+                ' user id in RelationID. StatusUsers joins users.ID to status.status_id, one row per status.
                 Dim insertUser As New SqlCeCommand("INSERT INTO users(ID, Text, in_reply_to_user_id, in_reply_to_status_id, RelationID, Created_at) Values (@ID, @Text, @in_reply_to_user_id, @in_reply_to_status_id, @RelationID, @Created_at)", s2)
                 insertUser.Parameters.Add(New SqlCeParameter("@ID", SqlDbType.Int, 60))
                 insertUser.Parameters.Add(New SqlCeParameter("@Text", SqlDbType.NVarChar, 4000))

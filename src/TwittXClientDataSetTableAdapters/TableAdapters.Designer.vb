@@ -413,8 +413,8 @@ Namespace TwittXClientDataSetTableAdapters
                 "wers_count, users.Text, users.in_reply_to_user_id, users.in_reply_to_status_id, "& _ 
                 "users.RelationID, status.friends_count, status.favourites_count, status.statuses"& _ 
                 "_count, status.Notifications, status.Is_Following, users.[index] AS Expr1, users"& _ 
-                ".ID AS Expr2, users.Created_at FROM status INNER JOIN users ON status.id = users"& _ 
-                ".RelationID"
+                ".ID AS Expr2, users.Created_at FROM status INNER JOIN users ON status.status_id ="& _ 
+                " users.ID"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         

@@ -60,20 +60,18 @@ Public Class LocalStoreTests
     End Sub
 
     <Fact>
-    Public Sub StatusUsersJoinsEachStatusWithTheUsersRowsThatNameIt()
-        TestStore.Execute("INSERT INTO status(id, screen_name, text) VALUES (@id, @name, @text)", "@id", "3", "@name", "three", "@text", "a")
-        TestStore.Execute("INSERT INTO status(id, screen_name, text) VALUES (@id, @name, @text)", "@id", "4", "@name", "four", "@text", "b")
-        TestStore.Execute("INSERT INTO users(ID, Text, RelationID, Created_at) VALUES (@id, @text, @rel, @at)", "@id", "90", "@text", "by three", "@rel", "3", "@at", "Fri")
-        TestStore.Execute("INSERT INTO users(ID, Text, RelationID) VALUES (@id, @text, @rel)", "@id", "91", "@text", "nobody", "@rel", "99")
+    Public Sub StatusUsersJoinsEachStatusWithItsOwnUsersRow()
+        TestStore.Execute("INSERT INTO status(id, screen_name, status_id) VALUES (@id, @name, @status)", "@id", "3", "@name", "three", "@status", "30")
+        TestStore.Execute("INSERT INTO status(id, screen_name, status_id) VALUES (@id, @name, @status)", "@id", "3", "@name", "three", "@status", "31")
+        TestStore.Execute("INSERT INTO status(id, screen_name, status_id) VALUES (@id, @name, @status)", "@id", "4", "@name", "four", "@status", "40")
+        TestStore.Execute("INSERT INTO users(ID, Text, RelationID, Created_at) VALUES (@id, @text, @rel, @at)", "@id", "30", "@text", "first", "@rel", "3", "@at", "Fri")
+        TestStore.Execute("INSERT INTO users(ID, Text, RelationID, Created_at) VALUES (@id, @text, @rel, @at)", "@id", "31", "@text", "second", "@rel", "3", "@at", "Sat")
+        TestStore.Execute("INSERT INTO users(ID, Text, RelationID) VALUES (@id, @text, @rel)", "@id", "91", "@text", "nobody", "@rel", "4")
 
         Dim joined As New TwittXClientDataSet.StatusUsersDataTable()
         Call New StatusUsersTableAdapter().Fill(joined)
-        Dim row = joined.Single()
-        Assert.Equal("three", row.screen_name)
-        Assert.Equal("by three", row.Text)
-        Assert.Equal(90, row.Expr2)
-        Assert.Equal(1, row.Expr1)
-        Assert.Equal("Fri", row.Created_at)
+        Assert.Equal({"1 three first 30 Fri", "2 three second 31 Sat"},
+                     joined.Select(Function(row) row.index & " " & row.screen_name & " " & row.Text & " " & row.Expr2 & " " & row.Created_at).OrderBy(Function(line) line))
     End Sub
 
     <Fact>

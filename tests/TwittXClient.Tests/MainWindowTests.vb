@@ -70,7 +70,7 @@ Public Class MainWindowTests
         form.XtraTabControl1.SelectedTabPage = form.XtraTabPage3
         Application.DoEvents()
         Assert.Equal(form.TwittXClientDataSet.status.Select(Function(row) row.screen_name & ": " & row.text).OrderBy(Function(line) line),
-                     form.StatusUsersGridControl.Rows.Cast(Of DataGridViewRow)().Select(Function(row) row.Cells("colscreen_name").Value & ": " & row.Cells("colText").Value).Distinct().OrderBy(Function(line) line))
+                     form.StatusUsersGridControl.Rows.Cast(Of DataGridViewRow)().Select(Function(row) row.Cells("colscreen_name").Value & ": " & row.Cells("colText").Value).OrderBy(Function(line) line))
         Assert.Equal(4, form.TwittXClientDataSet.Inbox.Count)
         Assert.Equal(2, form.TwittXClientDataSet.SentBox.Count)
         Assert.Equal("sample_user", window.Service.Saved("Users_Info.xml").Root.<screen_name>.Value)

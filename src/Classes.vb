@@ -272,7 +272,7 @@ Namespace Framework
     ''' <summary>
     ''' AddFavorite() - Add A Status As Favorite
     ''' </summary>
-    Public Function AddFavorite(ByVal Username As String, ByVal Password As String, ByVal StatusId As Integer)
+    Public Function AddFavorite(ByVal Username As String, ByVal Password As String, ByVal StatusId As Long)
         Dim uri = String.Format(My.Settings.TwitterUrl & "favorites/create/{0}.xml", StatusId)
 
         Dim URI1 As New Uri(uri)
@@ -284,7 +284,7 @@ Namespace Framework
     ''' <summary>
     ''' DestroyFavorite - The method does the Opposite of Add Favorite()
     ''' </summary>
-    Public Function DestroyFavorite(ByVal Username As String, ByVal Password As String, ByVal StatusId As Integer)
+    Public Function DestroyFavorite(ByVal Username As String, ByVal Password As String, ByVal StatusId As Long)
         Dim uri = String.Format(My.Settings.TwitterUrl & "favorites/destroy/{0}.xml", StatusId)
 
         Dim URI1 As New Uri(uri)
@@ -296,7 +296,7 @@ Namespace Framework
     ''' <summary>
     ''' DestroyDirectMsg() - Tries To Delete a Receive/Sent Direct Message
     ''' </summary>
-    Public Function DestroyDirectMsg(ByVal Username As String, ByVal Password As String, ByVal Message_Id As Integer)
+    Public Function DestroyDirectMsg(ByVal Username As String, ByVal Password As String, ByVal Message_Id As Long)
         Dim uri = String.Format(My.Settings.TwitterUrl & "direct_messages/destroy/{0}.xml", Message_Id)
 
         Dim URI1 As New Uri(uri)

@@ -314,7 +314,7 @@ Partial Public Class TwittXClientDataSet
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Overloads Function AddusersRow(ByVal ID As Integer, ByVal Text As String, ByVal in_reply_to_user_id As String, ByVal in_reply_to_status_id As String, ByVal RelationID As String, ByVal Created_at As String) As usersRow
+        Public Overloads Function AddusersRow(ByVal ID As Long, ByVal Text As String, ByVal in_reply_to_user_id As String, ByVal in_reply_to_status_id As String, ByVal RelationID As String, ByVal Created_at As String) As usersRow
             Dim rowusersRow As usersRow = CType(Me.NewRow,usersRow)
             Dim columnValuesArray() As Object = New Object() {Nothing, ID, Text, in_reply_to_user_id, in_reply_to_status_id, RelationID, Created_at}
             rowusersRow.ItemArray = columnValuesArray
@@ -354,7 +354,7 @@ Partial Public Class TwittXClientDataSet
         Private Sub InitClass()
             Me.columnindex = New Global.System.Data.DataColumn("index", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnindex)
-            Me.columnID = New Global.System.Data.DataColumn("ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnID = New Global.System.Data.DataColumn("ID", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnID)
             Me.columnText = New Global.System.Data.DataColumn("Text", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnText)

@@ -227,7 +227,7 @@ Partial Public Class TwittXClientDataSet
                     ByVal Notifications As String,  _
                     ByVal Is_Following As String,  _
                     ByVal Expr1 As Integer,  _
-                    ByVal Expr2 As Integer,  _
+                    ByVal Expr2 As Long,  _
                     ByVal Created_at As String) As StatusUsersRow
             Dim rowStatusUsersRow As StatusUsersRow = CType(Me.NewRow,StatusUsersRow)
             Dim columnValuesArray() As Object = New Object() {index, id, name, screen_name, location, description, profile_image_url, _protected, followers_count, Text, in_reply_to_user_id, in_reply_to_status_id, RelationID, friends_count, favourites_count, statuses_count, Notifications, Is_Following, Expr1, Expr2, Created_at}
@@ -316,7 +316,7 @@ Partial Public Class TwittXClientDataSet
             MyBase.Columns.Add(Me.columnIs_Following)
             Me.columnExpr1 = New Global.System.Data.DataColumn("Expr1", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnExpr1)
-            Me.columnExpr2 = New Global.System.Data.DataColumn("Expr2", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnExpr2 = New Global.System.Data.DataColumn("Expr2", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnExpr2)
             Me.columnCreated_at = New Global.System.Data.DataColumn("Created_at", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCreated_at)

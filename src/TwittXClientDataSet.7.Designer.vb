@@ -126,10 +126,10 @@ Partial Public Class TwittXClientDataSet
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property ID() As Integer
+        Public Property ID() As Long
             Get
                 Try 
-                    Return CType(Me(Me.tableusers.IDColumn),Integer)
+                    Return CType(Me(Me.tableusers.IDColumn),Long)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'ID' in table 'users' is DBNull.", e)
                 End Try
@@ -552,10 +552,10 @@ Partial Public Class TwittXClientDataSet
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property Expr2() As Integer
+        Public Property Expr2() As Long
             Get
                 Try 
-                    Return CType(Me(Me.tableStatusUsers.Expr2Column),Integer)
+                    Return CType(Me(Me.tableStatusUsers.Expr2Column),Long)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Expr2' in table 'StatusUsers' is DBNull.", e)
                 End Try

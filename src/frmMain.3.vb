@@ -31,11 +31,20 @@ Partial Public Class frmMain
 
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
+            ' The tables are filled from the local database first, so the bound lists show the last
+            ' stored data before any new download, even when a later step of the load fails.
+            Me.FavoritesTableAdapter.Fill(Me.TwittXClientDataSet.Favorites)
+            Me.TweetsTableAdapter.Fill(Me.TwittXClientDataSet.Tweets)
+            Me.InboxTableAdapter.Fill(Me.TwittXClientDataSet.Inbox)
+            Me.SentBoxTableAdapter.Fill(Me.TwittXClientDataSet.SentBox)
+            Me.StatusUsersTableAdapter.Fill(Me.TwittXClientDataSet.StatusUsers)
+            Me.UsersTableAdapter.Fill(Me.TwittXClientDataSet.users)
+            Me.StatusTableAdapter.Fill(Me.TwittXClientDataSet.status)
             txtUsername.Focus()
             ' The login boxes are filled from the saved settings, and an empty setting leaves the
-            ' box empty.
+            ' box empty. The password is saved encrypted for this Windows user (see the login).
             txtUsername.Text = My.Settings.Username
-            txtPassword.Text = My.Settings.Password
+            If My.Settings.Password <> "" Then txtPassword.Text = System.Text.Encoding.UTF8.GetString(System.Security.Cryptography.ProtectedData.Unprotect(Convert.FromBase64String(My.Settings.Password), Nothing, System.Security.Cryptography.DataProtectionScope.CurrentUser))
 
             'this is language code of current spell checker  language
             Dim lCultureInfo As System.Globalization.CultureInfo = New System.Globalization.CultureInfo("en-us")
@@ -50,16 +59,8 @@ Partial Public Class frmMain
             SpellChecker1.UseSharedDictionaries = False
 
             SpellChecker1.Dictionaries.Add(lspellCheckerISpellDictionaryEng)
-            ' The tables are filled from the local database, so the bound lists show the last
-            ' stored data before any new download.
-            Me.FavoritesTableAdapter.Fill(Me.TwittXClientDataSet.Favorites)
-            Me.TweetsTableAdapter.Fill(Me.TwittXClientDataSet.Tweets)
-            Me.InboxTableAdapter.Fill(Me.TwittXClientDataSet.Inbox)
-            Me.SentBoxTableAdapter.Fill(Me.TwittXClientDataSet.SentBox)
-            Me.StatusUsersTableAdapter.Fill(Me.TwittXClientDataSet.StatusUsers)
-            Me.UsersTableAdapter.Fill(Me.TwittXClientDataSet.users)
-            Me.StatusTableAdapter.Fill(Me.TwittXClientDataSet.status)
         Catch ex As Exception
+            XtraMessageBox.Show(ex.Message, Application.ProductName, MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
         End Try
     End Sub
     Private Sub StatusBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -73,11 +74,11 @@ Partial Public Class frmMain
 
     Function GetUpdates(ByVal PageNum As Integer)
         Try
-            ' The local tables are emptied before the download. If the download throws, they stay
-            ' empty until a later refresh succeeds.
-            CleanUp()
+            ' The local tables are emptied only after the download, so a failed download keeps
+            ' them as they were and says so below.
             Dim tweet2 As New TweetTweet
             tweet2.GetFriendTimeline(myUsername, myPassword, PageNum, Environment.CurrentDirectory + "\friends_timeline.xml")
+            CleanUp()
             ' RunWorkerAsync throws InvalidOperationException on a worker that is still running,
             ' so a busy worker is left alone.
             If bwUpdate.IsBusy Then
@@ -85,7 +86,7 @@ Partial Public Class frmMain
                 bwUpdate.RunWorkerAsync()
             End If
         Catch ex As Exception
-
+            XtraMessageBox.Show("There Was An Error With Your Request Please Try Again Later.", Application.ProductName, MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
         End Try
 
         ' There is no declared return type, so the result is an Object that is always Nothing.
@@ -96,16 +97,16 @@ Partial Public Class frmMain
     Function GetFavorites(ByVal PageNum As Integer)
         Try
             'This Procedure is responsible for Pulling Favortied Tweets
-            CleanUpFavorites()
             Dim tweet2 As New TweetTweet
             tweet2.GetFavorites(myUsername, myPassword, PageNum, Environment.CurrentDirectory + "\Favorites.xml")
+            CleanUpFavorites()
             ' The favorites worker turns the downloaded Favorites.xml into the Favorites table,
             ' whoever asks for the page: the login, the refresh or the paging buttons.
             If bwFavorites.IsBusy = False Then
                 bwFavorites.RunWorkerAsync()
             End If
         Catch ex As Exception
-
+            XtraMessageBox.Show("There Was An Error With Your Request Please Try Again Later.", Application.ProductName, MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
         End Try
         Return Nothing
     End Function
@@ -114,12 +115,12 @@ Partial Public Class frmMain
     ''' </summary>
     Function GetDirectMsgs(ByVal Count As Integer)
         Try
-            CleanUpMessages()
             Dim tweet2 As New TweetTweet
             tweet2.GetDirectMessages(myUsername, myPassword, Count, Environment.CurrentDirectory + "\Direct_Inbox.xml")
+            CleanUpMessages()
 
         Catch ex As Exception
-
+            XtraMessageBox.Show("There Was An Error With Your Request Please Try Again Later.", Application.ProductName, MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
         End Try
         Return Nothing
 
@@ -131,14 +132,15 @@ Partial Public Class frmMain
             ' GetDirectMsgs already emptied Inbox and SentBox. Clearing them again only touches
             ' the tables, so Direct_Inbox.xml from that call is kept. Call GetDirectMsgs first,
             ' because only this method starts the worker.
-            CleanUpMessages()
             Dim tweet2 As New TweetTweet
             tweet2.GetSentMessages(myUsername, myPassword, PageNumber, Environment.CurrentDirectory + "\Direct_Sent.xml")
+            CleanUpMessages()
         Catch ex As Exception
-
+            XtraMessageBox.Show("There Was An Error With Your Request Please Try Again Later.", Application.ProductName, MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
         Finally
             ' This is in Finally, so the direct-message worker starts even when the download
-            ' failed. It then works from whatever files are already on disk.
+            ' failed. It then works from whatever files are already on disk, and skips the
+            ' messages that the tables already hold.
             If bwDirectMsg.IsBusy Then
             Else
                 bwDirectMsg.RunWorkerAsync()
@@ -159,14 +161,14 @@ Partial Public Class frmMain
     End Function
     Function GetMentions(ByVal Count As Integer)
         Try
-            CleanUpMentions()
             Dim tweet2 As New TweetTweet
             tweet2.GetMentions(myUsername, myPassword, Count, Environment.CurrentDirectory + "\Mentions.xml")
+            CleanUpMentions()
             If bwMentions.IsBusy = False Then
                 bwMentions.RunWorkerAsync()
             End If
         Catch ex As Exception
-
+            XtraMessageBox.Show("There Was An Error With Your Request Please Try Again Later.", Application.ProductName, MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
         End Try
         Return Nothing
 

@@ -29,10 +29,10 @@ Partial Public Class frmMain
             Dim friends = From statusDisplay In statusElement
             For Each Status As XElement In friends
                 ' A new connection is opened and closed for each status, so every row is committed
-                ' on its own.
-                Dim s2 As New SqlCeConnection(My.Settings.TwittXClientConnectionString)
-                ' Nothing checks for an existing row. Loading the same file again inserts each
-                ' status again, and what a repeat does depends on the table's keys.
+                ' on its own; Using closes it when an insert throws.
+                Using s2 As New SqlCeConnection(My.Settings.TwittXClientConnectionString)
+                ' A status already in the table is skipped below, so loading the same file again
+                ' (as the reload after a direct message from the Home tab does) lists no status twice.
                 Dim query2 As String = "INSERT INTO Status(id, name, text, created_at, screen_name, location, description, profile_image_url, followers_count, friends_count, Is_Following, protected, favourites_count, statuses_count, status_id) Values (@id, @name, @text, @created_at, @screen_name, @location, @description, @profile_image_url, @followers_count, @friends_count, @Is_Following, @protected, @favourites_count, @statuses_count, @status_id)"
                 Dim insertCmd2 As New SqlCeCommand(query2, s2)
                 insertCmd2.Parameters.Add(New SqlCeParameter("@id", SqlDbType.Int, 60))
@@ -76,7 +76,7 @@ Partial Public Class frmMain
                 ' Each status also gets a users row: its own id, text and reply fields, with the author's
                 ' user id in RelationID. StatusUsers joins users.ID to status.status_id, one row per status.
                 Dim insertUser As New SqlCeCommand("INSERT INTO users(ID, Text, in_reply_to_user_id, in_reply_to_status_id, RelationID, Created_at) Values (@ID, @Text, @in_reply_to_user_id, @in_reply_to_status_id, @RelationID, @Created_at)", s2)
-                insertUser.Parameters.Add(New SqlCeParameter("@ID", SqlDbType.Int, 60))
+                insertUser.Parameters.Add(New SqlCeParameter("@ID", SqlDbType.BigInt, 60))
                 insertUser.Parameters.Add(New SqlCeParameter("@Text", SqlDbType.NVarChar, 4000))
                 insertUser.Parameters.Add(New SqlCeParameter("@in_reply_to_user_id", SqlDbType.NVarChar, 100))
                 insertUser.Parameters.Add(New SqlCeParameter("@in_reply_to_status_id", SqlDbType.NVarChar, 100))
@@ -90,12 +90,17 @@ Partial Public Class frmMain
                 insertUser.Parameters("@Created_at").Value = Status.Elements("created_at").Value
 
                 s2.Open()
-                insertCmd2.ExecuteNonQuery()
-                insertUser.ExecuteNonQuery()
+                Dim stored As New SqlCeCommand("SELECT COUNT(*) FROM Status WHERE status_id = @status_id", s2)
+                stored.Parameters.Add(New SqlCeParameter("@status_id", SqlDbType.NVarChar, 500)).Value = Status.Elements("id").Value
+                If CInt(stored.ExecuteScalar()) = 0 Then
+                    insertCmd2.ExecuteNonQuery()
+                    insertUser.ExecuteNonQuery()
+                End If
                 ' Each status costs at least 60 ms, so a file of 20 statuses takes 1.2 s or more
                 ' before the completion handler runs.
                 Threading.Thread.Sleep(60)
                 s2.Close()
+                End Using
             Next
         Catch ex As Exception
             ' Any failure stops the loop, whether the file is missing or malformed or an insert is
@@ -153,7 +158,7 @@ ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbDirectMsgs.ItemClic
             DirectMsgInfo2 = From message4 In DirectMsg2
             If DirectMsgInfo.Elements("id").Count >= 0 Then
                 For Each user As XElement In DirectMsgInfo
-                    Dim S As New SqlCeConnection(My.Settings.TwittXClientConnectionString)
+                    Using S As New SqlCeConnection(My.Settings.TwittXClientConnectionString)
                     Dim query As String = "INSERT INTO Inbox(id, sender, text, recipient_id, created_at, sender_screen_name, recipient_screen_name, profile_image_url, message_id) Values (@id, @sender, @text, @recipient_id, @created_at, @sender_screen_name, @recipient_screen_name, @profile_image_url, @message_id)"
                     Dim insertCmd As New SqlCeCommand(query, S)
 
@@ -181,8 +186,12 @@ ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbDirectMsgs.ItemClic
                     ' The message id is written to both id and message_id.
                     insertCmd.Parameters("@message_id").Value = user.Elements("id").Value
                     S.Open()
-                    insertCmd.ExecuteNonQuery()
+                    ' A message already in the inbox (the same file loaded again) is not inserted twice.
+                    Dim stored As New SqlCeCommand("SELECT COUNT(*) FROM Inbox WHERE message_id = @message_id", S)
+                    stored.Parameters.Add(New SqlCeParameter("@message_id", SqlDbType.NVarChar, 300)).Value = user.Elements("id").Value
+                    If CInt(stored.ExecuteScalar()) = 0 Then insertCmd.ExecuteNonQuery()
                     S.Close()
+                    End Using
                 Next
             End If
 
@@ -190,7 +199,7 @@ ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbDirectMsgs.ItemClic
             ' not loaded on that run.
             If DirectMsgInfo2.Elements("id").Count >= 0 Then
                 For Each user2 As XElement In DirectMsgInfo2
-                    Dim S2 As New SqlCeConnection(My.Settings.TwittXClientConnectionString)
+                    Using S2 As New SqlCeConnection(My.Settings.TwittXClientConnectionString)
                     Dim query2 As String = "INSERT INTO SentBox(id, sender_id, text, recipient_id, created_at, sender_screen_name, recipient_screen_name, profile_image_url) Values (@id, @sender_id, @text, @recipient_id, @created_at, @sender_screen_name, @recipient_screen_name, @profile_image_url)"
                     Dim insertCmd2 As New SqlCeCommand(query2, S2)
                     insertCmd2.Parameters.Add(New SqlCeParameter("@id", SqlDbType.NVarChar, 100))
@@ -210,8 +219,11 @@ ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbDirectMsgs.ItemClic
                     insertCmd2.Parameters("@recipient_screen_name").Value = user2.Elements("recipient_screen_name").Value
                     insertCmd2.Parameters("@profile_image_url").Value = user2.Elements("recipient").Elements("profile_image_url").Value
                     S2.Open()
-                    insertCmd2.ExecuteNonQuery()
+                    Dim stored As New SqlCeCommand("SELECT COUNT(*) FROM SentBox WHERE id = @id", S2)
+                    stored.Parameters.Add(New SqlCeParameter("@id", SqlDbType.NVarChar, 100)).Value = user2.Elements("id").Value
+                    If CInt(stored.ExecuteScalar()) = 0 Then insertCmd2.ExecuteNonQuery()
                     S2.Close()
+                    End Using
                 Next
             End If
         Catch ex As Exception
@@ -257,14 +269,15 @@ ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbDirectMsgs.ItemClic
                 GetUpdates(1)
             End If
         Catch ex As Exception
+            XtraMessageBox.Show("There Was An Error With Your Request Please Try Again Later.", Application.ProductName, MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
         Finally
-            ' This Finally also runs after the Exit Sub in the direct-message branch and after a
-            ' failed send, so every click ends by starting the timeline reload and re-enabling the
-            ' button.
+            ' This Finally also runs after the Exit Sub in the direct-message branch, so every
+            ' click that sent its text ends by starting the timeline reload, which clears the box.
+            ' After a failed send the label does not read SENT and the typed text stays.
             IsAutoUpdate = False
             ' RunWorkerAsync throws if the worker is already running, so a click during a reload
             ' leaves that reload running and does not queue a second one.
-            If bwUpdate.IsBusy = False Then
+            If bwUpdate.IsBusy = False And txtCharCount.Text = "SENT" Then
                 bwUpdate.RunWorkerAsync()
             End If
             cmdUpdate.Enabled = True
@@ -338,6 +351,8 @@ ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbDirectMsgs.ItemClic
         Try
             Dim dMsg As New TweetTweet
             dMsg.TweetDirect(cboDirectFollower.Text.Trim, txtDirectMsgTxt.Text)
+            txtDMsgChars.ForeColor = Color.Green
+            txtDMsgChars.Text = "SENT"
             Dim r2 As DialogResult = XtraMessageBox.Show("Your Direct Message Has Been Successfully Sent.", Application.ProductName, MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
 
         Catch ex As Exception
@@ -346,8 +361,6 @@ ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbDirectMsgs.ItemClic
         Finally
             ' This runs after both the success message and the warning, so both mailboxes are
             ' fetched again whatever the outcome.
-            txtDMsgChars.ForeColor = Color.Green
-            txtDMsgChars.Text = "SENT"
             GetDirectMsgs(200)
             GetSentDirectMsgs(1)
         End Try

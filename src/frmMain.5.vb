@@ -40,7 +40,8 @@ Partial Public Class frmMain
                 'If the user wants to save credentials
                 If ckRememberMe.CheckState = CheckState.Checked Then
                     My.Settings.Username = txtUsername.Text.Trim()
-                    My.Settings.Password = txtPassword.Text.Trim()
+                    ' The password is saved encrypted for this Windows user (DPAPI), never as plain text.
+                    My.Settings.Password = Convert.ToBase64String(System.Security.Cryptography.ProtectedData.Protect(System.Text.Encoding.UTF8.GetBytes(txtPassword.Text.Trim()), Nothing, System.Security.Cryptography.DataProtectionScope.CurrentUser))
                     My.Settings.Save()
                 End If
 
@@ -100,7 +101,7 @@ Partial Public Class frmMain
             Me.GetProfileData(Me.txtUsername.Text.Trim())
 
         Catch ex As Exception
-
+            XtraMessageBox.Show("There Was An Error With Your Request Please Try Again Later.", Application.ProductName, MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
         End Try
 
         Return Nothing
@@ -268,7 +269,7 @@ Partial Public Class frmMain
 
         Try
             Dim sRow As TwittXClient.TwittXClientDataSet.statusRow = CType(CType(StatusBindingSource.Current, DataRowView).Row, TwittXClientDataSet.statusRow)
-            Dim status_id As Integer = CInt(sRow.status_id)
+            Dim status_id As Long = CLng(sRow.status_id)
             Dim favorites As New TweetTweet()
             favorites.AddFavorite(Globals.myUsername, Globals.myPassword, status_id)
             Dim result = XtraMessageBox.Show("You Have Successfully Added This Tweet To Your Favorites.", Application.ProductName, MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
@@ -283,9 +284,9 @@ Partial Public Class frmMain
     Private Sub pbInboxRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbInboxRemove.Click
 
         Try
-            Dim message_id As Integer = 0
+            Dim message_id As Long = 0
             Dim inbRow As TwittXClient.TwittXClientDataSet.InboxRow = CType(CType(InboxBindingSource1.Current, DataRowView).Row, TwittXClientDataSet.InboxRow)
-            message_id = CInt(inbRow.message_id)
+            message_id = CLng(inbRow.message_id)
             Dim remove As New TweetTweet()
             remove.DestroyDirectMsg(Globals.myUsername, Globals.myPassword, message_id)
             Dim result = XtraMessageBox.Show("You Have Successfully Removed The Selected Message.", Application.ProductName, MessageBoxButtons.OKCancel, MessageBoxIcon.Information)

@@ -15,8 +15,9 @@ Partial Public Class frmMain
             Dim users = From tweet In xmlTweets Select tweet
             For Each tweet As XElement In users
                 ' Each status gets its own connection, opened and closed around a single insert
-                ' with no transaction, so rows written before a failure stay in the database.
-                Dim cnString As SqlCeConnection = New SqlCeConnection(My.Settings.TwittXClientConnectionString)
+                ' with no transaction, so rows written before a failure stay in the database; Using
+                ' closes the connection when the insert throws.
+                Using cnString As SqlCeConnection = New SqlCeConnection(My.Settings.TwittXClientConnectionString)
                 Dim insertQuery As String = "INSERT INTO Tweets(id, name, text, created_at, screen_name, location, description, profile_image_url, followers_count, friends_count, Is_Following, protected, url, mention_id) Values (@id, @name, @text, @created_at, @screen_name, @location, @description, @profile_image_url, @followers_count, @friends_count, @Is_Following, @protected, @url, @mention_id)"
                 Dim InsertCmd As SqlCeCommand = New SqlCeCommand(insertQuery, cnString)
 
@@ -58,11 +59,15 @@ Partial Public Class frmMain
                 InsertCmd.Parameters("@Is_Following").Value = tweet.Elements("user").Elements("following").Value
 
                 cnString.Open()
-                InsertCmd.ExecuteNonQuery()
+                ' A mention already in the table (the same file loaded again) is not inserted twice.
+                Dim stored As New SqlCeCommand("SELECT COUNT(*) FROM Tweets WHERE mention_id = @mention_id", cnString)
+                stored.Parameters.Add(New SqlCeParameter("@mention_id", SqlDbType.NVarChar, 300)).Value = tweet.Elements("id").Value
+                If CInt(stored.ExecuteScalar()) = 0 Then InsertCmd.ExecuteNonQuery()
                 ' The pause runs on the worker thread for every row, so a batch of 200 mentions
                 ' adds about 20 seconds to the load.
                 Threading.Thread.Sleep(100)
                 cnString.Close()
+                End Using
             Next
         Catch ex As Exception
             ' Any failure in loading or inserting ends the loop, and the remaining statuses are
@@ -141,7 +146,7 @@ Partial Public Class frmMain
             Dim SelectedRow As TwittXClientDataSet.TweetsRow = rowView.Row
             ' Any failure from here on, including no selected row, shows the same message in the
             ' handler below.
-            Dim TweetID As Integer = SelectedRow.mention_id
+            Dim TweetID As Long = CLng(SelectedRow.mention_id)
             Dim TweetMe As New Framework.TweetTweet
             TweetMe.AddFavorite(Globals.myUsername, Globals.myPassword, TweetID)
             Dim Result As System.Windows.Forms.DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show("You Have Successfully Added This Tweet To Your Favorites.", Application.ProductName, MessageBoxButtons.OKCancel, MessageBoxIcon.Asterisk)
@@ -176,15 +181,15 @@ Partial Public Class frmMain
                 Call GetUpdates(1)
                 Call GetMentions(200)
             End If
+            ' The typed text is cleared only once it was sent; a failed send keeps it.
+            txtMentionUpdate.Text = ""
         Catch ex As Exception
-
+            DevExpress.XtraEditors.XtraMessageBox.Show("There Was An Error With Your Request Please Try Again Later.", Application.ProductName, MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
         Finally
             ' The mentions worker starts only when it is idle and the refresh worker is running.
             If bwMentions.IsBusy = False And bwRefreshData.IsBusy Then
                 bwMentions.RunWorkerAsync()
             End If
-            ' This runs even when sending fails, so the typed text is cleared either way.
-            txtMentionUpdate.Text = ""
             cmdMentionUpdate.Enabled = True
         End Try
     End Sub
@@ -226,14 +231,12 @@ Partial Public Class frmMain
             Dim rowView As DataRowView = FavoritesBindingSource.Current
             Dim SelectedRow As TwittXClientDataSet.FavoritesRow = rowView.Row
             Dim TweetMe As New Framework.TweetTweet
-            TweetMe.DestroyFavorite(Globals.myUsername, Globals.myPassword, SelectedRow.tweet_id)
+            TweetMe.DestroyFavorite(Globals.myUsername, Globals.myPassword, CLng(SelectedRow.tweet_id))
             Dim Result As System.Windows.Forms.DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show("You Have Successfully Removed This Tweet From Your Favorites.", Application.ProductName, MessageBoxButtons.OKCancel, MessageBoxIcon.Asterisk)
+            ' Only a favorite that the service removed leaves the local list.
+            FavoritesBindingSource.RemoveCurrent()
         Catch ex As Exception
             Dim Result As System.Windows.Forms.DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show("Twitter Is Currently Overloaded Or You Have Not Selected A Tweet To Remove.", Application.ProductName, MessageBoxButtons.OKCancel, MessageBoxIcon.Exclamation)
-        Finally
-            ' This runs even when the server call failed, so the row leaves the local list either
-            ' way.
-            FavoritesBindingSource.RemoveCurrent()
         End Try
     End Sub
     Private Sub pbFavReply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbFavReply.Click
@@ -394,12 +397,12 @@ Partial Public Class frmMain
 
                 End If
             Catch ex As Exception
-
+                DevExpress.XtraEditors.XtraMessageBox.Show("There Was An Error With Your Request Please Try Again Later.", Application.ProductName, MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
             Finally
                 IsAutoUpdate = False
-                ' The update worker is started after every send attempt, including one that
-                ' failed, unless it is already running.
-                If bwUpdate.IsBusy = False Then
+                ' The update worker is started after every send that went through, unless it is
+                ' already running; after a failed send the typed text stays.
+                If bwUpdate.IsBusy = False And txtCharCount.Text = "SENT" Then
                     bwUpdate.RunWorkerAsync()
                 End If
                 cmdUpdate.Enabled = True

@@ -35,14 +35,40 @@ Public Class MainWindowTests
         Return window.Service.Read(Sub(file) tweet.GetSentMessages(TestService.User, TestService.Password, 1, file)).Root.<direct_message>.<text>.Select(Function(t) t.Value)
     End Function
 
+    ''' <summary>Runs the handler while the service can't be reached, and returns the message it showed.</summary>
+    Private Function Offline(ByVal handler As String) As String
+        Dim live As String = Settings.Default.TwitterUrl
+        Settings.Default("TwitterUrl") = "http://127.0.0.1:1/"
+        Try
+            window.Handle(handler)
+            window.WaitUntil(Function() True)
+        Finally
+            Settings.Default("TwitterUrl") = live
+        End Try
+        Return window.Shown.Last()
+    End Function
+
     <Fact>
     Public Sub AtStartTheLoginBoxesHoldWhatALoginWithRememberMeSaved()
         form.ckRememberMe.Checked = True
         window.LogIn()
+        Assert.DoesNotContain(TestService.Password, Settings.Default.Password)
         Using nextStart As New frmMain()
             nextStart.Show()
             Assert.Equal(TestService.User, nextStart.txtUsername.Text)
             Assert.Equal(TestService.Password, nextStart.txtPassword.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub WithoutItsDictionaryTheWindowStillShowsTheStoredListsAndSaysWhatIsMissing()
+        File.Delete(Path.Combine(window.Service.Folder, "english.aff"))
+        TestStore.Execute("INSERT INTO status(id, screen_name, text, status_id) VALUES (@id, @name, @text, @status)", "@id", "4", "@name", "ann_reader", "@text", "Book club meets on Friday.", "@status", "1033")
+        Using nextStart As New frmMain()
+            nextStart.Show()
+            Application.DoEvents()
+            Assert.Equal("Book club meets on Friday.", nextStart.TwittXClientDataSet.status.Single().text)
+            Assert.Contains("english.aff", window.Shown.Last())
         End Using
     End Sub
 
@@ -93,6 +119,9 @@ Public Class MainWindowTests
         window.Handle("cmdRefresh_Click")
         window.WaitUntil(Function() form.TwittXClientDataSet.status.Count = 20 AndAlso form.DataRepeater1.Controls.Count = 20)
         Assert.Equal(newest, form.TwittXClientDataSet.status(0).text)
+
+        Assert.Equal("There Was An Error With Your Request Please Try Again Later.", Offline("cmdRefresh_Click"))
+        Assert.Equal(20, New TwittXClientDataSetTableAdapters.statusTableAdapter().GetData().Count)
     End Sub
 
     <Fact>
@@ -120,6 +149,14 @@ Public Class MainWindowTests
         Assert.Equal("SENT", form.txtCharCount.Text)
         window.WaitUntil(Function() True)
         Assert.Equal("See you there.", ServiceSent().First())
+        Assert.Equal(20, form.TwittXClientDataSet.status.Count)
+        Assert.Equal("", form.txtUpdate.Text)
+
+        form.txtDirectMessage.Text = ""
+        form.txtUpdate.Text = "A draft written offline."
+        Assert.Equal("There Was An Error With Your Request Please Try Again Later.", Offline("cmdUpdate_Click"))
+        Assert.Equal("A draft written offline.", form.txtUpdate.Text)
+        form.txtDirectMessage.Text = "ann_reader"
         window.Handle("cmdClearMessageBox_Click")
         Assert.Equal({"", ""}, {form.txtUpdate.Text, form.txtDirectMessage.Text})
     End Sub
@@ -140,6 +177,7 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub OnASelectedStatusFavoriteUnfollowAndBlockReachTheService()
+        tweet.PostUpdate("ann_reader", "annpass", "Saved you a seat at the reading.", "web")
         window.LogIn()
         MainWindow.SelectRow(form.StatusBindingSource, "screen_name", "ann_reader")
         Dim statusId As String = CType(CType(form.StatusBindingSource.Current, DataRowView).Row, TwittXClientDataSet.statusRow).status_id
@@ -154,6 +192,7 @@ Public Class MainWindowTests
         Assert.DoesNotContain("bob_writer", New Twitter(TestService.User, TestService.Password).User.Followers().Select(Function(u) u.ScreenName))
         Assert.Equal({"You Have Successfully Added This Tweet To Your Favorites.", "You Have Successfully Removed The Selected Follower.", "You Have Successfully Blocked The Selected Follower."}, window.Shown)
         Assert.Equal(18, form.StatusBindingSource.Count)
+        Assert.Equal(4, form.InboxBindingSource1.Count)
     End Sub
 
     <Fact>
@@ -175,6 +214,9 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub DirectMessagesOpenSendDeleteReplyAndRemove()
+        Globals.myUsername = "ann_reader"
+        Globals.myPassword = "annpass"
+        tweet.DirectMessage(TestService.User, "Running late, save me a seat.")
         window.LogIn()
         window.Handle("BarButtonItem1_ItemClick")
         Assert.Same(form.xtbDirectMsgs, form.XtraTabControl1.SelectedTabPage)
@@ -202,20 +244,24 @@ Public Class MainWindowTests
         window.Handle("pbInboxRemove_Click")
         Dim inbox = window.Service.Read(Sub(file) tweet.GetDirectMessages(TestService.User, TestService.Password, 200, file))
         Assert.DoesNotContain(firstId, inbox.Root.<direct_message>.<id>.Select(Function(i) i.Value))
-        Assert.Equal(3, form.InboxBindingSource1.Count)
+        Assert.Equal(4, form.InboxBindingSource1.Count)
         window.Handle("pbSentRemoval_Click")
         Assert.Equal(2, form.SentBoxBindingSource1.Count)
 
         window.Handle("cmdRefreshDirectMsg_Click")
-        window.WaitUntil(Function() form.TwittXClientDataSet.SentBox.Count = 3 AndAlso form.DataRepeater2.Controls.Count = 3)
+        window.WaitUntil(Function() form.TwittXClientDataSet.SentBox.Count = 3 AndAlso form.DataRepeater2.Controls.Count = 4)
+        form.bwDirectMsg.RunWorkerAsync()
+        window.WaitUntil(Function() True)
+        Assert.Equal({4, 3}, {form.TwittXClientDataSet.Inbox.Count, form.TwittXClientDataSet.SentBox.Count})
     End Sub
 
     <Fact>
     Public Sub MentionsLoadAndTheirReplyFavoriteRemoveAndPostWork()
+        tweet.PostUpdate("ann_reader", "annpass", "@sample_user saved you a seat", "web")
         window.LogIn()
         window.Handle("bbAtReplies_ItemClick")
         Assert.Same(form.XtraTabPage1, form.XtraTabControl1.SelectedTabPage)
-        Assert.Equal(5, form.DataRepeater5.Controls.Count)
+        Assert.Equal(6, form.DataRepeater5.Controls.Count)
         Assert.All(MainWindow.Shows(form.DataRepeater5, form.Label24), Sub(text) Assert.Contains("@sample_user", text))
 
         Dim first = CType(CType(form.TweetsBindingSource1.Current, DataRowView).Row, TwittXClientDataSet.TweetsRow)
@@ -225,7 +271,7 @@ Public Class MainWindowTests
         window.Handle("pbMentionFav_Click")
         Assert.Equal(first.mention_id, ServiceFavorites().First())
         window.Handle("pbRemoveMention_Click")
-        Assert.Equal(4, form.TweetsBindingSource1.Count)
+        Assert.Equal(5, form.TweetsBindingSource1.Count)
         window.Handle("cmdMentionClear_Click")
         Assert.Equal("", form.txtMentionUpdate.Text)
 
@@ -242,7 +288,14 @@ Public Class MainWindowTests
         Assert.Equal(mentions.Root.<status>.<id>.Select(Function(i) i.Value).OrderBy(Function(id) id), form.TweetsBindingSource1.Cast(Of DataRowView)().Select(Function(row) CStr(row("mention_id"))).OrderBy(Function(id) id))
         window.Handle("pbRemoveMention_Click")
         window.Handle("cmdRefreshMentions_Click")
-        window.WaitUntil(Function() form.TweetsBindingSource1.Count = 5)
+        window.WaitUntil(Function() form.TweetsBindingSource1.Count = 6)
+        form.bwMentions.RunWorkerAsync()
+        window.WaitUntil(Function() True)
+        Assert.Equal(6, form.TwittXClientDataSet.Tweets.Count)
+
+        form.txtMentionUpdate.Text = "Written while offline"
+        Assert.Equal("There Was An Error With Your Request Please Try Again Later.", Offline("cmdMentionUpdate_Click"))
+        Assert.Equal("Written while offline", form.txtMentionUpdate.Text)
     End Sub
 
     <Fact>
@@ -259,6 +312,9 @@ Public Class MainWindowTests
         window.WaitUntil(Function() form.TwittXClientDataSet.Favorites.Count = 20)
         window.Handle("cmdFavnext_Click")
         window.WaitUntil(Function() form.TwittXClientDataSet.Favorites.Count = 3)
+        window.Handle("cmdFavnext_Click")
+        window.WaitUntil(Function() form.TwittXClientDataSet.Favorites.Count = 0)
+        window.Handle("pbRemoveFav_Click")
         window.Handle("cmdFavHome_Click")
         window.WaitUntil(Function() form.TwittXClientDataSet.Favorites.Count = 20)
         Assert.Equal(firstPage, form.TwittXClientDataSet.Favorites.Select(Function(f) f.tweet_id).ToArray())
@@ -270,7 +326,7 @@ Public Class MainWindowTests
         window.Handle("pbRemoveFav_Click")
         Assert.DoesNotContain(firstId, ServiceFavorites())
         Assert.Equal(19, form.FavoritesBindingSource.Count)
-        Assert.Equal({"To Send This @ Reply You Must navigate Home.", "You Have Successfully Removed This Tweet From Your Favorites."}, window.Shown)
+        Assert.Equal({"Twitter Is Currently Overloaded Or You Have Not Selected A Tweet To Remove.", "To Send This @ Reply You Must navigate Home.", "You Have Successfully Removed This Tweet From Your Favorites."}, window.Shown)
     End Sub
 
     <Fact>

@@ -44,7 +44,7 @@ Public Class ServiceCallTests
         tweet.GetDirectMessages("ann_reader", "annpass", 200, service.Folder & "\Direct_Inbox.xml")
         Assert.Equal(sent.<id>.Value, service.Saved("Direct_Inbox.xml").Root.<direct_message>.First().<id>.Value)
 
-        tweet.DestroyDirectMsg(TestService.User, TestService.Password, CInt(sent.<id>.Value))
+        tweet.DestroyDirectMsg(TestService.User, TestService.Password, CLng(sent.<id>.Value))
         tweet.GetSentMessages(TestService.User, TestService.Password, 1, service.Folder & "\Direct_Sent.xml")
         Assert.DoesNotContain(sent.<id>.Value, service.Saved("Direct_Sent.xml").Root.<direct_message>.<id>.Select(Function(i) i.Value))
     End Sub

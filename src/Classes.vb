@@ -43,19 +43,19 @@ Namespace Framework
     ''' <remarks>Expects 3 strings</remarks>
     Public Sub PostTweet(ByVal username As String, ByVal password As String, ByVal tweet As String)
         Try
-            tweet = tweet & "&source=TwittX_Reloaded"
+            tweet = HttpUtility.UrlEncode(tweet) & "&source=TwittX_Reloaded"
 
             Dim credentials As String = Convert.ToBase64String((Encoding.UTF8.GetBytes(username + ":" + password)))
             Dim postData As Byte() = Encoding.ASCII.GetBytes(("status=" + tweet))
-            ' Create Proxy Server Url
-            Dim uri As New Uri(ProxyServer.ToString)
-            Dim proxy As New WebProxy(uri)
-            proxy.BypassProxyOnLocal = False
 
             Dim request As HttpWebRequest = CType(WebRequest.Create(My.Settings.TwitterUrl & "statuses/update.xml"), HttpWebRequest)
 
 
             If BypassProxy = False Then
+                ' Create Proxy Server Url
+                Dim uri As New Uri(ProxyServer.ToString)
+                Dim proxy As New WebProxy(uri)
+                proxy.BypassProxyOnLocal = False
                 request.Proxy = proxy
             End If
 
@@ -67,8 +67,11 @@ Namespace Framework
             Dim stream As Stream = request.GetRequestStream
             stream.Write(postData, 0, postData.Length)
             stream.Close()
+            ' Reading the answer completes the post; a refusal or a network error reaches the caller.
+            request.GetResponse().Close()
 
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 
@@ -113,7 +116,10 @@ Namespace Framework
             request = WebRequest.Create(URL2)
             request.Method = "GET"
             response = request.GetResponse
-            photoBMP = New Bitmap(response.GetResponseStream)
+            ' The bitmap reads from a copy of the answer, which lives as long as the bitmap does.
+            Dim copy As New MemoryStream()
+            response.GetResponseStream.CopyTo(copy)
+            photoBMP = New Bitmap(copy)
             response.Close()
 
             Return photoBMP
@@ -128,7 +134,9 @@ Namespace Framework
             Dim request As HttpWebRequest = WebRequest.Create(URL)
             request.Method = "GET"
             Dim response As HttpWebResponse = request.GetResponse
-            Dim photoBMP As New Bitmap(response.GetResponseStream)
+            Dim copy As New MemoryStream()
+            response.GetResponseStream.CopyTo(copy)
+            Dim photoBMP As New Bitmap(copy)
             response.Close()
             Return photoBMP
         Catch ex As Exception
@@ -155,6 +163,7 @@ Namespace Framework
         Dim response As HttpWebResponse = TryCast(request.GetResponse(), HttpWebResponse)
         Dim readStream As New StreamReader(response.GetResponseStream())
         reponseString = readStream.ReadToEnd()
+        readStream.Close()
 
         Return response.StatusCode = HttpStatusCode.OK
     End Function
@@ -174,6 +183,7 @@ Namespace Framework
         Dim readStream As New StreamReader(response.GetResponseStream())
 
         Dim reponseString As String = readStream.ReadToEnd()
+        readStream.Close()
         Dim doc As New XmlDocument()
         doc.LoadXml(reponseString)
 
@@ -189,7 +199,7 @@ Namespace Framework
         Dim strResponse As String = String.Empty
 
 
-        strRequestURL = My.Settings.TwitterUrl & "friendships/create/"
+        strRequestURL = My.Settings.TwitterUrl & "friendships/create/" & username & ".xml"
 
 
         Dim request As HttpWebRequest = TryCast(HttpWebRequest.Create(strRequestURL), HttpWebRequest)
@@ -213,11 +223,13 @@ Namespace Framework
 
         Dim stream As Stream = request.GetRequestStream()
         stream.Write(Encoding.ASCII.GetBytes(screenname), 0, screenname.Length)
+        stream.Close()
 
 
         Dim response As HttpWebResponse = TryCast(request.GetResponse(), HttpWebResponse)
         Dim readStream As New StreamReader(response.GetResponseStream())
         strResponse = readStream.ReadToEnd()
+        readStream.Close()
 
         Return response.StatusCode = HttpStatusCode.OK
     End Function
@@ -331,6 +343,7 @@ Namespace Framework
 
         Catch ex As Exception
             My.Application.Log.WriteEntry(ex.ToString, TraceEventType.Critical, 6198)
+            Throw
         End Try
 
         Return Nothing
@@ -348,17 +361,16 @@ Namespace Framework
 
         Dim request As HttpWebRequest = TryCast(HttpWebRequest.Create(strRequestURL), HttpWebRequest)
 
-        ' Create Proxy Server Url
-        Dim uri As New Uri(ProxyServer.ToString)
-        Dim proxy As New WebProxy(uri)
-        proxy.BypassProxyOnLocal = False
-
 
         request.Credentials = New NetworkCredential(Globals.myUsername, Globals.myPassword)
         request.Method = "POST"
         request.ContentType = "application/x-www-form-urlencoded"
 
         If BypassProxy = False Then
+            ' Create Proxy Server Url
+            Dim uri As New Uri(ProxyServer.ToString)
+            Dim proxy As New WebProxy(uri)
+            proxy.BypassProxyOnLocal = False
             request.Proxy = proxy
         End If
 
@@ -366,6 +378,7 @@ Namespace Framework
         Dim response As HttpWebResponse = TryCast(request.GetResponse(), HttpWebResponse)
         Dim readStream As New StreamReader(response.GetResponseStream())
         strResponse = readStream.ReadToEnd()
+        readStream.Close()
 
         Return response.StatusCode = HttpStatusCode.OK
     End Function
@@ -384,6 +397,7 @@ Namespace Framework
         Dim readStream As New StreamReader(response.GetResponseStream())
 
         Dim reponseString As String = readStream.ReadToEnd()
+        readStream.Close()
         Dim doc As New XmlDocument()
         doc.LoadXml(reponseString)
 
@@ -419,6 +433,7 @@ Namespace Framework
         Dim response As HttpWebResponse = TryCast(request.GetResponse(), HttpWebResponse)
         Dim readStream As New StreamReader(response.GetResponseStream())
         strResponse = readStream.ReadToEnd()
+        readStream.Close()
 
         Return response.StatusCode = HttpStatusCode.OK
     End Function
@@ -444,6 +459,7 @@ Namespace Framework
         Dim readStream As New StreamReader(response.GetResponseStream())
 
         Dim reponseString As String = readStream.ReadToEnd()
+        readStream.Close()
 
 
         Dim EndAt As Integer = reponseString.IndexOf("</statuses>") + 11
@@ -478,6 +494,7 @@ Namespace Framework
         Dim readStream As New StreamReader(response.GetResponseStream())
 
         Dim reponseString As String = readStream.ReadToEnd()
+        readStream.Close()
         Dim doc As New XmlDocument()
         doc.LoadXml(reponseString)
         doc.Save(SaveLocation)
@@ -504,6 +521,7 @@ Namespace Framework
         Dim readStream As New StreamReader(response.GetResponseStream())
 
         Dim reponseString As String = readStream.ReadToEnd()
+        readStream.Close()
         Dim doc As New XmlDocument()
         doc.LoadXml(reponseString)
         doc.Save(SaveLocation)
@@ -531,6 +549,7 @@ Namespace Framework
         Dim readStream As New StreamReader(response.GetResponseStream())
 
         Dim reponseString As String = readStream.ReadToEnd()
+        readStream.Close()
         Dim doc As New XmlDocument()
         doc.LoadXml(reponseString)
         doc.Save(SaveLocation)
@@ -565,6 +584,7 @@ Namespace Framework
         Dim response As HttpWebResponse = TryCast(request1.GetResponse(), HttpWebResponse)
         Dim readStream As New StreamReader(response.GetResponseStream())
         Dim responseString As String = readStream.ReadToEnd()
+        readStream.Close()
 
         Return response.StatusCode = HttpStatusCode.OK
     End Function
@@ -606,6 +626,7 @@ Namespace Framework
         Dim readStream As New StreamReader(response.GetResponseStream())
 
         Dim reponseString As String = readStream.ReadToEnd()
+        readStream.Close()
         Dim doc As New XmlDocument()
         doc.LoadXml(reponseString)
         doc.Save(SaveLocation)
@@ -634,6 +655,7 @@ Namespace Framework
         Dim readStream As New StreamReader(response.GetResponseStream())
 
         Dim reponseString As String = readStream.ReadToEnd()
+        readStream.Close()
         Dim doc As New XmlDocument()
         doc.LoadXml(reponseString)
         doc.Save(SaveLocation)
@@ -661,6 +683,7 @@ Namespace Framework
         Dim readStream As New StreamReader(response.GetResponseStream())
 
         Dim reponseString As String = readStream.ReadToEnd()
+        readStream.Close()
         Dim doc As New XmlDocument()
         doc.LoadXml(reponseString)
         doc.Save(SaveLocation)
@@ -686,6 +709,7 @@ Namespace Framework
         Dim readStream As New StreamReader(response.GetResponseStream())
 
         Dim reponseString As String = readStream.ReadToEnd()
+        readStream.Close()
         Dim doc As New XmlDocument()
         doc.LoadXml(reponseString)
         doc.Save(SaveLocation)
@@ -710,6 +734,7 @@ Namespace Framework
         Dim readStream As New StreamReader(response.GetResponseStream())
 
         Dim reponseString As String = readStream.ReadToEnd()
+        readStream.Close()
         Dim doc As New XmlDocument()
         doc.LoadXml(reponseString)
         doc.Save(System.Environment.CurrentDirectory + "\Users_Info.xml")
@@ -739,6 +764,7 @@ Public Class SearchTwitter
         Dim readStream As New StreamReader(response.GetResponseStream())
 
         Dim reponseString As String = readStream.ReadToEnd()
+        readStream.Close()
         Dim doc As New XmlDocument()
         doc.LoadXml(reponseString)
         doc.Save(SaveLocation)
@@ -798,23 +824,32 @@ Public Class MyProfile
         Dim requestUrl As String = String.Format(My.Settings.TwitterUrl & "account/update_profile_image.xml")
         Dim RewriteFile As Byte()
         Dim Request As System.Net.HttpWebRequest = DirectCast(Net.WebRequest.Create(requestUrl), Net.HttpWebRequest)
-        Request.ContentType = "multipart/form-data" '// Can Change Accordingly
+        ' The file goes as the "image" field of a multipart body, under the user's credentials.
+        Dim bound As String = Guid.NewGuid().ToString()
+        Request.ContentType = "multipart/form-data; boundary=" & bound
+        Request.Credentials = New NetworkCredential(Globals.myUsername, Globals.myPassword)
         Request.Method = "POST"
         Request.AllowWriteStreamBuffering = True
 
         Dim requestStream As System.IO.Stream = Request.GetRequestStream
         RewriteFile = My.Computer.FileSystem.ReadAllBytes(FileName)
+        Dim head As Byte() = Encoding.UTF8.GetBytes("--" & bound & vbCrLf & "Content-Disposition: form-data; name=""image""; filename=""" & Path.GetFileName(FileName) & """" & vbCrLf & vbCrLf)
+        Dim tail As Byte() = Encoding.ASCII.GetBytes(vbCrLf & "--" & bound & "--" & vbCrLf)
+        requestStream.Write(head, 0, head.Length)
         requestStream.Write(RewriteFile, 0, RewriteFile.Length)
+        requestStream.Write(tail, 0, tail.Length)
+        requestStream.Close()
         Dim Response As HttpWebResponse = DirectCast(Request.GetResponse, HttpWebResponse)
 
         Dim responseReader As New System.IO.StreamReader(Response.GetResponseStream)
-        requestStream.Close()
 
         Dim reponseString As String = responseReader.ReadToEnd
+        responseReader.Close()
 
+        ' The answer is the updated user, kept where GetUserInfo keeps it.
         Dim doc As New XmlDocument()
         doc.LoadXml(reponseString)
-        doc.Save("C:\")
+        doc.Save(System.Environment.CurrentDirectory + "\Users_Info.xml")
 
         Return Nothing
     End Function
@@ -835,13 +870,20 @@ Public Class MyProfile
         request.Method = HTTPMethod
         request.MaximumAutomaticRedirections = 4
         request.MaximumResponseHeadersLength = 4
-        request.ContentLength = 7000
         request.Credentials = New NetworkCredential(Globals.myUsername, Globals.myPassword)
 
 
         bytes = My.Computer.FileSystem.ReadAllBytes(FileName)
+        ' The file goes as the "image" field of a multipart body, whose length is sent first.
+        Dim bound As String = Guid.NewGuid().ToString()
+        request.ContentType = "multipart/form-data; boundary=" & bound
+        Dim head As Byte() = Encoding.UTF8.GetBytes("--" & bound & vbCrLf & "Content-Disposition: form-data; name=""image""; filename=""" & Path.GetFileName(FileName) & """" & vbCrLf & vbCrLf)
+        Dim tail As Byte() = Encoding.ASCII.GetBytes(vbCrLf & "--" & bound & "--" & vbCrLf)
+        request.ContentLength = head.Length + bytes.Length + tail.Length
         Dim requestStream As Stream = request.GetRequestStream
+        requestStream.Write(head, 0, head.Length)
         requestStream.Write(bytes, 0, bytes.Length)
+        requestStream.Write(tail, 0, tail.Length)
         Thread.Sleep(300)
         requestStream.Close()
 
@@ -858,6 +900,7 @@ Public Class MyProfile
             srResponse.Close()
         Catch ex As Exception
             My.Application.Log.WriteEntry(ex.ToString, TraceEventType.Critical, 6198)
+            Throw
         End Try
 
         Return Nothing

@@ -59,7 +59,8 @@ Namespace ApiService
         ''' <summary>
         ''' Reads the request line, the headers and a body of Content-Length bytes; Nothing when the
         ''' client has closed the connection. A POST with neither
-        ''' Content-Length nor a body, as Mono's HttpWebRequest sends one, has an empty body.
+        ''' Content-Length nor a body, as Mono's HttpWebRequest sends one, has an empty body. The fields
+        ''' of a form-encoded body join those of the query string.
         ''' </summary>
         Public Shared Function Read(ByVal stream As Stream) As Request
             Dim head As New List(Of Byte)()
@@ -92,6 +93,7 @@ Namespace ApiService
                 If count = 0 Then Exit While
                 offset += count
             End While
+            If If(request.ContentType, "").StartsWith("application/x-www-form-urlencoded") Then request.Query.Add(HttpUtility.ParseQueryString(Encoding.ASCII.GetString(request.Body)))
             Return request
         End Function
     End Class
@@ -153,7 +155,7 @@ Namespace ApiService
         ''' <summary>
         ''' Answers the one request of a connection. The body runs to the end of the connection, without a
         ''' Content-Length: Mono's HttpWebRequest gives a connection back to its pool only once it has read
-        ''' to the end, and the program leaves many of its responses unclosed.
+        ''' to the end, and the program leaves the answers to refused requests unclosed.
         ''' </summary>
         Private Sub Answer(ByVal client As TcpClient)
             Using client
@@ -238,10 +240,6 @@ Namespace ApiService
                         .RecipientId = recipient.Id, .Text = If(query("text"), ""), .CreatedAt = Date.UtcNow}
                     messages.Add(message)
                     Return MessageXml(message, root)
-                Case "friendships/create"
-                    ' AddFollower names the user in the body ("NAME.xml") of a POST to friendships/create/.
-                    Dim named As String = Encoding.ASCII.GetString(request.Body).Trim()
-                    Return Follow(viewer, Find(If(named.EndsWith(".xml"), named.Substring(0, named.Length - 4), named)), root)
                 Case "account/update_profile_colors"
                     Dim keys() As String = {"Profile_Background_Color", "Profile_Text_Color", "Profile_Link_Color", "Profile_Sidebar_Fill_Color", "Profile_Sidebar_Border_Color"}
                     For i As Integer = 0 To keys.Length - 1
@@ -415,11 +413,12 @@ Namespace ApiService
         End Function
 
         ''' <summary>
-        ''' Takes the image out of the multipart body that the program's ImageUploader builds: its part
+        ''' Takes the image out of a multipart body with one part, the form field "image": its part
         ''' headers end at the first blank line, and the bytes run, one character each in ISO-8859-1,
         ''' to the line break before the closing boundary (lines end as the sender's platform ends them).
         ''' </summary>
         Private Shared Sub ReceiveImage(ByVal account As Account, ByVal request As Request)
+            If request.ContentType Is Nothing OrElse request.ContentType.IndexOf("boundary=", StringComparison.OrdinalIgnoreCase) < 0 Then Throw New ServiceError(403, "The image must be sent as multipart/form-data.")
             Dim boundary As String = request.ContentType.Substring(request.ContentType.IndexOf("boundary=", StringComparison.OrdinalIgnoreCase) + 9).Trim(""""c)
             Dim body As String = Encoding.GetEncoding("iso-8859-1").GetString(request.Body)
             Dim headersEnd As Integer = body.IndexOf(vbLf & vbLf)

@@ -323,10 +323,12 @@ Public Class MainWindowTests
         Dim firstId As String = first.tweet_id
         window.Handle("pbFavReply_Click")
         Assert.Equal("@" & first.screen_name & " ", form.txtUpdate.Text)
+        Assert.Equal("Twitter Is Currently Overloaded Or You Have Not Selected A Tweet To Remove.", Offline("pbRemoveFav_Click"))
+        Assert.Equal(20, form.FavoritesBindingSource.Count)
         window.Handle("pbRemoveFav_Click")
         Assert.DoesNotContain(firstId, ServiceFavorites())
         Assert.Equal(19, form.FavoritesBindingSource.Count)
-        Assert.Equal({"Twitter Is Currently Overloaded Or You Have Not Selected A Tweet To Remove.", "To Send This @ Reply You Must navigate Home.", "You Have Successfully Removed This Tweet From Your Favorites."}, window.Shown)
+        Assert.Equal({"Twitter Is Currently Overloaded Or You Have Not Selected A Tweet To Remove.", "To Send This @ Reply You Must navigate Home.", "Twitter Is Currently Overloaded Or You Have Not Selected A Tweet To Remove.", "You Have Successfully Removed This Tweet From Your Favorites."}, window.Shown)
     End Sub
 
     <Fact>

@@ -31,6 +31,13 @@ Public Class ServiceCallTests
 
         tweet.GetMentions("ann_reader", "annpass", 200, service.Folder & "\Mentions.xml")
         Assert.Equal("fish & chips #soon @ann_reader", Texts(service.Saved("Mentions.xml")).First())
+
+        Globals.BypassProxy = True
+        Globals.ProxyServerAdd = Nothing
+        tweet.PostTweet(TestService.User, TestService.Password, "tea + cake & crème brûlée")
+        tweet.GetFriendTimeline(TestService.User, TestService.Password, 1, service.Folder & "\friends_timeline.xml")
+        Assert.Equal("tea + cake & crème brûlée", Texts(service.Saved("friends_timeline.xml")).First())
+        Assert.Throws(Of WebException)(Sub() tweet.PostTweet(TestService.User, "wrong", "not posted"))
     End Sub
 
     <Fact>
@@ -75,6 +82,7 @@ Public Class ServiceCallTests
         Assert.Contains("SampleUser01", client.User.Friends().Select(Function(u) u.ScreenName))
         tweet.RemoveFollower("SampleUser01")
         Assert.DoesNotContain("SampleUser01", client.User.Friends().Select(Function(u) u.ScreenName))
+        Assert.Throws(Of WebException)(Function() tweet.FollowUser("nobody_by_that_name"))
 
         Globals.BypassProxy = True
         Assert.True(tweet.AddFollower("ExampleDeveloper"))
@@ -104,6 +112,16 @@ Public Class ServiceCallTests
         Assert.Matches("/profile_images/sample_user/MyTwittXImg\d+\.png$", user.<profile_image_url>.Value)
         Dim served As Bitmap = tweet.BitmapFromWeb(user.<profile_image_url>.Value)
         Assert.Equal(New Size(30, 20), served.Size)
+
+        Dim other As String = Path.Combine(service.Folder, "other.png")
+        Using image As New Bitmap(12, 8)
+            image.Save(other, Imaging.ImageFormat.Png)
+        End Using
+        Call New MyProfile().NewImage(other, TestService.User)
+        Assert.Equal(New Size(12, 8), tweet.BitmapFromWeb(service.Saved("Users_Info.xml").Root.<profile_image_url>.Value).Size)
+        Call New MyProfile().UpdateImage(picture, TestService.User)
+        tweet.GetUserInfo(TestService.User, TestService.Password)
+        Assert.Equal(New Size(30, 20), tweet.BitmapFromWeb(service.Saved("Users_Info.xml").Root.<profile_image_url>.Value).Size)
     End Sub
 
     <Fact>

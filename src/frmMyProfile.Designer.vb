@@ -604,6 +604,7 @@ Partial Class frmMyProfile
         Me.txtTextColor.TabIndex = 7
         ConditionValidationRule5.ConditionOperator = DevExpress.XtraEditors.DXErrorProvider.ConditionOperator.Contains
         ConditionValidationRule5.ErrorText = "Incorrect HTML Color (e.g #FFFFFF)"
+        ConditionValidationRule5.Value1 = "#"
         Me.DxValidationProvider1.SetValidationRule(Me.txtTextColor, ConditionValidationRule5)
         '
         'LabelControl4

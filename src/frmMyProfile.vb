@@ -81,7 +81,7 @@ Public Class frmMyProfile
                 p_Followings = info.<friends_count>.Value
                 Profile_Back_Color = info.<Profile_Background_Color>.Value
                 If Profile_Back_Color = "" Then
-                    txtProfileBackColor.Text = "#000000"
+                    Profile_Back_Color = "#000000"
                 End If
                 Profile_Text_Color = info.<profile_text_color>.Value
                 Profile_Link_Color = info.<profile_link_color>.Value
@@ -132,7 +132,8 @@ Public Class frmMyProfile
             End If
 
         Catch ex As Exception
-
+            Dim msgInvalid As DialogResult
+            msgInvalid = XtraMessageBox.Show("Please Verify All Information Entered Is Correct And Try Again", Application.ProductName, MessageBoxButtons.OKCancel, MessageBoxIcon.Warning)
         End Try
     End Sub
 
@@ -235,14 +236,13 @@ Public Class frmMyProfile
 
     End Sub
     Private Sub bwSavePImage_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bwSavePImage.DoWork
-        ' Exceptions are swallowed here, so RunWorkerCompleted sees no error and always shows the
-        ' same message.
+        ' A failed upload is passed on, so RunWorkerCompleted finds it in e.Error.
         Try
             Dim upLoadImage As New TwittXClient.TwitterProfile.ImageUploader
             upLoadImage.UploadMyImage(ofdProfileImage.FileName)
 
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
@@ -250,7 +250,11 @@ Public Class frmMyProfile
         Try
             pbLoading.Visible = False
             Dim pImageSave As DialogResult
-            pImageSave = XtraMessageBox.Show("Your Profile Image Has Been Successfully Updated", Application.ProductName, MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
+            If e.Error IsNot Nothing Then
+                pImageSave = XtraMessageBox.Show("Twitter Is Currently Overloaded Please Try Again Later.", Application.ProductName, MessageBoxButtons.OKCancel, MessageBoxIcon.Exclamation)
+            Else
+                pImageSave = XtraMessageBox.Show("Your Profile Image Has Been Successfully Updated", Application.ProductName, MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
+            End If
 
 
         Catch ex As Exception

@@ -12,7 +12,7 @@ Namespace TwitterProfile
             Return Generator.Next(MinNumber, MaxNumber)
         End Function
         ''' <summary>
-        ''' Extension is the last three characters of the path, so "photo.jpeg" gives "peg".
+        ''' Extension is the file's own extension without its dot, so "photo.jpeg" gives "jpeg".
         ''' Expect100Continue is turned off for the whole process.
         ''' </summary>
         Public Function UploadMyImage(ByVal FileName As String)
@@ -22,7 +22,7 @@ Namespace TwitterProfile
             'Generate Random Number for the Boundary
             Dim bound As String = Guid.NewGuid().ToString()
             'Fetch the Extension of the image
-            Dim Extension As String = FileName.Substring(FileName.Length - 3)
+            Dim Extension As String = Path.GetExtension(FileName).TrimStart("."c)
             Dim RandomImage As New UpdateProfile
             Dim RandomFileName As String = RandomImage.RandomNumber(9999999, 999999)
             'Create the Http webRequest
@@ -55,7 +55,7 @@ Namespace TwitterProfile
             memo.AppendLine(boundary)
             ' The sent name is "MyTwittXImg" plus a number from 99 to 998 plus the extension, e.g.
             ' "MyTwittXImg512.png".
-            memo.AppendLine(String.Format("Content-Disposition:form-data); name=""image""); filename=""{0}""", "MyTwittXImg" & RandomNumber(999, 99).ToString & "." & Extension))
+            memo.AppendLine(String.Format("Content-Disposition: form-data; name=""image""; filename=""{0}""", "MyTwittXImg" & RandomNumber(999, 99).ToString & "." & Extension))
             memo.AppendLine("Content-Type: image/" & Extension)
             ' A blank line ends the part headers. ISO-8859-1 maps each byte to one character and
             ' back, so the image bytes reach fileData unchanged.

@@ -17,10 +17,9 @@ Namespace TwitterProfile
             Return Generator.Next(MinNumber, MaxNumber)
         End Function
         Public Function UpdateProfileColors(Optional ByVal Profile_BK_Color As String = "FFFFFF", Optional ByVal Profile_Text_Color As String = "000000", Optional ByVal Profile_Link_Color As String = "0000CC", Optional ByVal SDBar_Fill_Color As String = "00FFBB", Optional ByVal Profile_Border_Color As String = "000000")
-            ' Values go in unescaped, so send colours as bare hex digits. A '#' would start the
-            ' URI fragment.
+            ' Values are escaped, so a colour may be given with its '#' (as the profile editor asks).
             Dim Base_URL As String = My.Settings.TwitterUrl & "account/update_profile_colors.xml?Profile_Background_Color={0}&Profile_Text_Color={1}&Profile_Link_Color={2}&Profile_Sidebar_Fill_Color={3}&Profile_Sidebar_Border_Color={4}"
-            Dim color2 As System.Uri = New System.Uri(String.Format(Base_URL, Profile_BK_Color, Profile_Text_Color, Profile_Link_Color, SDBar_Fill_Color, Profile_Border_Color))
+            Dim color2 As System.Uri = New System.Uri(String.Format(Base_URL, Web.HttpUtility.UrlEncode(Profile_BK_Color), Web.HttpUtility.UrlEncode(Profile_Text_Color), Web.HttpUtility.UrlEncode(Profile_Link_Color), Web.HttpUtility.UrlEncode(SDBar_Fill_Color), Web.HttpUtility.UrlEncode(Profile_Border_Color)))
             PerformWebRequest(color2, "POST")
         End Function
         Public Function Updatedevice(ByVal Device As String)
@@ -35,8 +34,8 @@ Namespace TwitterProfile
             PerformWebRequest(tosend, "POST")
         End Function
         ''' <summary>
-        ''' Errors are logged under event id 99851 and swallowed, so callers cannot tell success
-        ''' from failure.
+        ''' Errors are logged under event id 99851 and passed on, so callers can tell success from
+        ''' failure.
         ''' </summary>
         Public Function PerformWebRequest(ByVal URI As Uri, ByVal HTTPMethod As String)
             Dim post As System.Net.HttpWebRequest = DirectCast(System.Net.WebRequest.Create(URI), Net.HttpWebRequest)
@@ -60,7 +59,7 @@ Namespace TwitterProfile
                 sr.Close()
             Catch ex As Exception
                 My.Application.Log.WriteEntry("Error While Upgrading Profile Colors. DETAILS: " & ex.ToString(), TraceEventType.Critical, 99851)
-                Exit Function
+                Throw
             End Try
         End Function
     End Class

@@ -432,6 +432,9 @@ Namespace ApiService
             If dataEnd > 0 AndAlso body(dataEnd - 1) = vbCr Then dataEnd -= 1
             If headersEnd < 0 OrElse dataEnd < dataStart Then Throw New ServiceError(403, "The image could not be read.")
             Dim headers As String = body.Substring(0, headersEnd)
+            ' The part's Content-Disposition is "form-data", with the parameter name="image".
+            Dim disposition() As String = headers.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries).Where(Function(line) line.StartsWith("Content-Disposition:", StringComparison.OrdinalIgnoreCase)).Select(Function(line) line.Substring(20).Split(";"c).Select(Function(part) part.Trim()).ToArray()).FirstOrDefault()
+            If disposition Is Nothing OrElse disposition(0) <> "form-data" OrElse Not disposition.Contains("name=""image""") Then Throw New ServiceError(403, "The image field is missing.")
             Dim nameStart As Integer = headers.IndexOf("filename=""")
             If nameStart < 0 Then Throw New ServiceError(403, "The image has no file name.")
             nameStart += 10

@@ -56,12 +56,14 @@ Public Class OtherScreensTests
 
         editor.txtTextColor.Text = ""
         Assert.Equal("Please Enter A Correct HTML Color Code. (e.g #FFFFFF)", Run(editor, "cmdUpdateColors_Click"))
-        editor.txtTextColor.Text = "123456"
+        editor.txtTextColor.Text = "#123456"
         editor.txtSideBarBorder.Text = "abcdef"
         Assert.Equal("Your Profile Color Changes Have Been Successfully Updated", Run(editor, "cmdUpdateColors_Click"))
         Assert.Equal({"123456", "abcdef"}, {UserShown().<profile_text_color>.Value, UserShown().<profile_sidebar_border_color>.Value})
 
         Assert.Equal("Please Select A Valid Device And Try Again.", Run(editor, "cmdUpdateDevice_Click"))
+        editor.cboDevice.Text = "Pager"
+        Assert.Equal("Please Verify That You Have Selected A Device And Try Again", Run(editor, "cmdUpdateDevice_Click"))
         editor.cboDevice.Text = "IM"
         Assert.Equal("Your Device Settings Have Been Successfully Saved.", Run(editor, "cmdUpdateDevice_Click"))
         Assert.Equal("im", UserShown().<device>.Value)
@@ -84,6 +86,16 @@ Public Class OtherScreensTests
         Assert.False(editor.pbLoading.Visible)
         Assert.Equal("Your Profile Image Has Been Successfully Updated", window.Shown.Last())
         Assert.Equal(New Drawing.Size(40, 30), tweet.BitmapFromWeb(UserShown().<profile_image_url>.Value).Size)
+
+        Dim live As String = Settings.Default.TwitterUrl
+        Settings.Default("TwitterUrl") = "http://127.0.0.1:1/"
+        Try
+            editor.bwSavePImage.RunWorkerAsync()
+            window.WaitUntil(Function() Not editor.bwSavePImage.IsBusy AndAlso window.Shown.Count > 1)
+        Finally
+            Settings.Default("TwitterUrl") = live
+        End Try
+        Assert.Equal("Twitter Is Currently Overloaded Please Try Again Later.", window.Shown.Last())
     End Sub
 
     <Fact>

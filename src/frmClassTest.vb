@@ -44,7 +44,7 @@ Public Class frmClassTest
             Next
 
         Catch ex As Exception
-
+            MessageBox.Show(Me, ex.Message, "Error")
         End Try
     End Sub
 
@@ -61,7 +61,7 @@ Public Class frmClassTest
             Me.GridControl2.DataSource = twitter2.User.Friends()
 
             Dim twitter3 As New TwittX.Client.Twitter("sample_user", "YOUR_PASSWORD", "TwittX Unleashed")
-            Me.GridControl2.DataSource = twitter3.Status.Show("sample_user")
+            Me.GridControl3.DataSource = twitter3.Status.Show("sample_user")
 
 
         Catch ex As Exception

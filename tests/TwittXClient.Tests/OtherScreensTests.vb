@@ -171,7 +171,8 @@ Public Class OtherScreensTests
             screen.Show()
             Application.DoEvents()
             Assert.Equal(3, CType(screen.GridControl1.DataSource, IList).Count)
-            Assert.True(CType(screen.GridControl2.DataSource, IList).Cast(Of TwittXFramework.TwittX.Client.TwitterStatus)().All(Function(s) s.User.ScreenName = "sample_user"))
+            Assert.Equal({"ann_reader", "bob_writer"}, CType(screen.GridControl2.DataSource, IList).Cast(Of TwittXFramework.TwittX.Client.TwitterUser)().Select(Function(u) u.ScreenName))
+            Assert.True(CType(screen.GridControl3.DataSource, IList).Cast(Of TwittXFramework.TwittX.Client.TwitterStatus)().All(Function(s) s.User.ScreenName = "sample_user"))
 
             screen.TextEdit1.Text = TestService.User
             screen.TextEdit2.Text = TestService.Password

@@ -69,8 +69,9 @@ Public Class frmSearch
                 If frmMain.StatusBindingSource.Position <= -1 Then
                     Dim result As DialogResult = XtraMessageBox.Show("No Results Were Found.  Please Try Different Keyword And Try Again.", Application.ProductName, MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
                     ' This branch alone refills frmMain's status table instead of calling
-                    ' RemoveFilter.
+                    ' RemoveFilter; either way the full table goes back in place of the empty view.
                     frmMain.StatusTableAdapter.Fill(frmMain.TwittXClientDataSet.status)
+                    frmMain.StatusBindingSource.DataSource = frmMain.TwittXClientDataSet.status
                 End If
             ElseIf cboSearchBy.Text = "Search Usernames" And cboArea.Text = "In Statuses" Then
                 Dim adapter As New statusTableAdapter
@@ -87,6 +88,7 @@ Public Class frmSearch
                 If frmMain.StatusBindingSource.Position <= -1 Then
                     Dim result As DialogResult = XtraMessageBox.Show("No Results Were Found.  Please Try Different Keyword And Try Again.", Application.ProductName, MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
                     frmMain.StatusBindingSource.RemoveFilter()
+                    frmMain.StatusBindingSource.DataSource = frmMain.TwittXClientDataSet.status
                 End If
             ElseIf cboSearchBy.Text = "Search Usernames" And cboArea.Text = "In Direct Messages" Then
                 'FILL LOGIC ** CREATING A DATIVEW OBJECT WITH OUR DATA SEARCHED
@@ -107,6 +109,7 @@ Public Class frmSearch
                 If frmMain.InboxBindingSource1.Position <= -1 Then
                     Dim result As DialogResult = XtraMessageBox.Show("No Results Were Found.  Please Try Different Keyword And Try Again.", Application.ProductName, MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
                     frmMain.InboxBindingSource1.RemoveFilter()
+                    frmMain.InboxBindingSource1.DataSource = frmMain.TwittXClientDataSet.Inbox
                 End If
             ElseIf cboSearchBy.Text = "Search Text" And cboArea.Text = "In Direct Messages" Then
                 Dim adapter As New InboxTableAdapter
@@ -123,6 +126,7 @@ Public Class frmSearch
                 If frmMain.InboxBindingSource1.Position <= -1 Then
                     Dim result As DialogResult = XtraMessageBox.Show("No Results Were Found.  Please Try Different Keyword And Try Again.", Application.ProductName, MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
                     frmMain.InboxBindingSource1.RemoveFilter()
+                    frmMain.InboxBindingSource1.DataSource = frmMain.TwittXClientDataSet.Inbox
                 End If
             ElseIf cboSearchBy.Text = "Search Usernames" And cboArea.Text = "In Sent Messages" Then
                 'FILL LOGIC ** CREATING A DATIVEW OBJECT WITH OUR DATA SEARCHED
@@ -142,6 +146,7 @@ Public Class frmSearch
                 If frmMain.SentBoxBindingSource1.Position <= -1 Then
                     Dim result As DialogResult = XtraMessageBox.Show("No Results Were Found.  Please Try Different Keyword And Try Again.", Application.ProductName, MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
                     frmMain.SentBoxBindingSource1.RemoveFilter()
+                    frmMain.SentBoxBindingSource1.DataSource = frmMain.TwittXClientDataSet.SentBox
                 End If
             ElseIf cboSearchBy.Text = "Search Text" And cboArea.Text = "In Sent Messages" Then
                 'FILL LOGIC ** CREATING A DATIVEW OBJECT WITH OUR DATA SEARCHED
@@ -160,6 +165,7 @@ Public Class frmSearch
                 If frmMain.SentBoxBindingSource1.Position <= -1 Then
                     Dim result As DialogResult = XtraMessageBox.Show("No Results Were Found.  Please Try Different Keyword And Try Again.", Application.ProductName, MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
                     frmMain.SentBoxBindingSource1.RemoveFilter()
+                    frmMain.SentBoxBindingSource1.DataSource = frmMain.TwittXClientDataSet.SentBox
                 End If
             ElseIf cboSearchBy.Text = "Search Usernames" And cboArea.Text = "In Favorites" Then
                 'FILL LOGIC ** CREATING A DATIVEW OBJECT WITH OUR DATA SEARCHED
@@ -177,6 +183,7 @@ Public Class frmSearch
                 If frmMain.FavoritesBindingSource.Position <= -1 Then
                     Dim result As DialogResult = XtraMessageBox.Show("No Results Were Found.  Please Try Different Keyword And Try Again.", Application.ProductName, MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
                     frmMain.FavoritesBindingSource.RemoveFilter()
+                    frmMain.FavoritesBindingSource.DataSource = frmMain.TwittXClientDataSet.Favorites
                 End If
             ElseIf cboSearchBy.Text = "Search Text" And cboArea.Text = "In Favorites" Then
                 'FILL LOGIC ** CREATING A DATIVEW OBJECT WITH OUR DATA SEARCHED
@@ -195,6 +202,7 @@ Public Class frmSearch
                 If frmMain.FavoritesBindingSource.Position <= -1 Then
                     Dim result As DialogResult = XtraMessageBox.Show("No Results Were Found.  Please Try Different Keyword And Try Again.", Application.ProductName, MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
                     frmMain.FavoritesBindingSource.RemoveFilter()
+                    frmMain.FavoritesBindingSource.DataSource = frmMain.TwittXClientDataSet.Favorites
                 End If
             ElseIf cboSearchBy.Text = "Search Usernames" And cboArea.Text = "In Mentions / @Replies" Then
                 'FILL LOGIC ** CREATING A DATIVEW OBJECT WITH OUR DATA SEARCHED
@@ -214,6 +222,7 @@ Public Class frmSearch
                 If frmMain.TweetsBindingSource1.Position <= -1 Then
                     Dim result As DialogResult = XtraMessageBox.Show("No Results Were Found.  Please Try Different Keyword And Try Again.", Application.ProductName, MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
                     frmMain.TweetsBindingSource1.RemoveFilter()
+                    frmMain.TweetsBindingSource1.DataSource = frmMain.TwittXClientDataSet.Tweets
                 End If
             ElseIf cboSearchBy.Text = "Search Text" And cboArea.Text = "In Mentions / @Replies" Then
                 'FILL LOGIC ** CREATING A DATIVEW OBJECT WITH OUR DATA SEARCHED
@@ -232,6 +241,7 @@ Public Class frmSearch
                 If frmMain.TweetsBindingSource1.Position <= -1 Then
                     Dim result As DialogResult = XtraMessageBox.Show("No Results Were Found.  Please Try Different Keyword And Try Again.", Application.ProductName, MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
                     frmMain.TweetsBindingSource1.RemoveFilter()
+                    frmMain.TweetsBindingSource1.DataSource = frmMain.TwittXClientDataSet.Tweets
                 End If
             Else
                 ' Reached when either combo is blank or holds text that matches none of its items.
@@ -240,7 +250,7 @@ Public Class frmSearch
 
 
         Catch ex As Exception
-
+            XtraMessageBox.Show(ex.Message, Application.ProductName, MessageBoxButtons.OKCancel, MessageBoxIcon.Warning)
         Finally
             ' Runs on every exit, including after a swallowed exception, so the Search button
             ' never stays disabled.
@@ -251,14 +261,19 @@ Public Class frmSearch
 
     Private Sub cmdReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdReset.Click
         Try
-            ' RemoveFilter clears only the Filter property, so a DataSource set by a search stays
-            ' in place. The five calls share one Try, so an exception in one skips the calls after
-            ' it.
+            ' RemoveFilter clears only the Filter property, so each list's full table also goes back
+            ' in place of the view a search set. The calls share one Try, so an exception in one
+            ' skips the calls after it.
             frmMain.StatusBindingSource.RemoveFilter()
+            frmMain.StatusBindingSource.DataSource = frmMain.TwittXClientDataSet.status
             frmMain.TweetsBindingSource1.RemoveFilter()
+            frmMain.TweetsBindingSource1.DataSource = frmMain.TwittXClientDataSet.Tweets
             frmMain.InboxBindingSource1.RemoveFilter()
+            frmMain.InboxBindingSource1.DataSource = frmMain.TwittXClientDataSet.Inbox
             frmMain.SentBoxBindingSource1.RemoveFilter()
+            frmMain.SentBoxBindingSource1.DataSource = frmMain.TwittXClientDataSet.SentBox
             frmMain.FavoritesBindingSource.RemoveFilter()
+            frmMain.FavoritesBindingSource.DataSource = frmMain.TwittXClientDataSet.Favorites
         Catch ex As Exception
 
         End Try

@@ -152,9 +152,18 @@ Public Class OtherScreensTests
             Assert.Equal(0, search.prgLoad.Position)
         Next
         window.WaitUntil(Function() form.DataRepeater1.Controls.Count = form.StatusBindingSource.Count)
+        Run(search, "cmdReset_Click")
+        Assert.Equal({20, 20, 4, 2, 5}, {form.StatusBindingSource.Count, form.FavoritesBindingSource.Count, form.InboxBindingSource1.Count, form.SentBoxBindingSource1.Count, form.TweetsBindingSource1.Count})
 
         search.txtSearchKeywords.Text = "no such words"
         Assert.Equal("No Results Were Found.  Please Try Different Keyword And Try Again.", Run(search, "cmdSearch_Click"))
+        Assert.Equal(5, form.TweetsBindingSource1.Count)
+        For Each by As String In {"Search Text", "Search Usernames"}
+            search.cboSearchBy.Text = by
+            search.cboArea.Text = "In Statuses"
+            Assert.Equal("No Results Were Found.  Please Try Different Keyword And Try Again.", Run(search, "cmdSearch_Click"))
+            Assert.Equal(20, form.StatusBindingSource.Count)
+        Next
         search.cboArea.Text = ""
         Assert.Equal("Please Make Sure You have Selected Where To Search And By Which Method.", Run(search, "cmdSearch_Click"))
         search.txtSearchKeywords.Text = ""

@@ -26,7 +26,7 @@ CREATE TABLE status (
 -- One row per status, tied to its status row through ID = status.status_id; RelationID holds the author's id.
 CREATE TABLE users (
     [index] INTEGER PRIMARY KEY AUTOINCREMENT,
-    ID INT,
+    ID BIGINT,
     Text NVARCHAR(4000),
     in_reply_to_user_id NVARCHAR(100),
     in_reply_to_status_id NVARCHAR(100),

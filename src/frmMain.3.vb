@@ -42,9 +42,8 @@ Partial Public Class frmMain
             Me.StatusTableAdapter.Fill(Me.TwittXClientDataSet.status)
             txtUsername.Focus()
             ' The login boxes are filled from the saved settings, and an empty setting leaves the
-            ' box empty. The password is saved encrypted for this Windows user (see the login).
+            ' box empty.
             txtUsername.Text = My.Settings.Username
-            If My.Settings.Password <> "" Then txtPassword.Text = System.Text.Encoding.UTF8.GetString(System.Security.Cryptography.ProtectedData.Unprotect(Convert.FromBase64String(My.Settings.Password), Nothing, System.Security.Cryptography.DataProtectionScope.CurrentUser))
 
             'this is language code of current spell checker  language
             Dim lCultureInfo As System.Globalization.CultureInfo = New System.Globalization.CultureInfo("en-us")
@@ -59,6 +58,9 @@ Partial Public Class frmMain
             SpellChecker1.UseSharedDictionaries = False
 
             SpellChecker1.Dictionaries.Add(lspellCheckerISpellDictionaryEng)
+            ' The password is saved encrypted for this Windows user (see the login). It is read last,
+            ' so a saved value that can't be read leaves only its own box empty.
+            If My.Settings.Password <> "" Then txtPassword.Text = System.Text.Encoding.UTF8.GetString(System.Security.Cryptography.ProtectedData.Unprotect(Convert.FromBase64String(My.Settings.Password), Nothing, System.Security.Cryptography.DataProtectionScope.CurrentUser))
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message, Application.ProductName, MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
         End Try

@@ -74,6 +74,7 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub LogInRefusesBlankAndWrongCredentialsThenLoadsEveryList()
+        tweet.PostUpdate("ann_reader", "annpass", "A status whose id is past 32 bits.", "web")
         window.Handle("cmdLogin_Click")
         window.WaitUntil(Function() window.Shown.Count = 1)
         form.txtUsername.Text = TestService.User

@@ -195,7 +195,7 @@ Partial Public Class frmMain
 
             For Each item As XElement In queryY
 
-                Dim con As New SqlCeConnection(My.Settings.TwittXClientConnectionString)
+                Using con As New SqlCeConnection(My.Settings.TwittXClientConnectionString)
                 Dim str1 As String = "INSERT INTO Favorites(id, name, text, created_at, screen_name, location, description, profile_image_url, followers_count, Is_Following, protected, favourites_count, statuses_count, tweet_id) Values (@id, @name, @text, @created_at, @screen_name, @location, @description, @profile_image_url, @followers_count, @Is_Following, @protected, @favourites_count, @statuses_count, @tweet_id)"
                 Dim cmd As New SqlCeCommand(str1, con)
 
@@ -237,6 +237,7 @@ Partial Public Class frmMain
                 Threading.Thread.Sleep(100)
 
                 con.Close()
+                End Using
             Next
 
         Catch ex As Exception

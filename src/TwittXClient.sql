@@ -2,7 +2,7 @@
 -- Each table keeps its autoincrement [index] key; the other columns are those the typed
 -- dataset, its table adapters and frmMain's INSERT statements use.
 
--- Friends timeline (frmMain.4.vb): the author's fields, the status text and the status id.
+-- Friends timeline (frmMain.TimelineAndDirectMessages.vb): the author's fields, the status text and the status id.
 CREATE TABLE status (
     [index] INTEGER PRIMARY KEY AUTOINCREMENT,
     id NVARCHAR(100),
@@ -34,7 +34,7 @@ CREATE TABLE users (
     Created_at NVARCHAR(100)
 );
 
--- Mentions (frmMain.6.vb).
+-- Mentions (frmMain.MentionsAndFollowers.vb).
 CREATE TABLE Tweets (
     [index] INTEGER PRIMARY KEY AUTOINCREMENT,
     Id INT,
@@ -53,7 +53,7 @@ CREATE TABLE Tweets (
     mention_id NVARCHAR(500)
 );
 
--- Direct messages received (frmMain.4.vb).
+-- Direct messages received (frmMain.TimelineAndDirectMessages.vb).
 CREATE TABLE Inbox (
     [index] INTEGER PRIMARY KEY AUTOINCREMENT,
     ID NVARCHAR(100),
@@ -67,7 +67,7 @@ CREATE TABLE Inbox (
     message_id NVARCHAR(500)
 );
 
--- Direct messages sent (frmMain.4.vb).
+-- Direct messages sent (frmMain.TimelineAndDirectMessages.vb).
 CREATE TABLE SentBox (
     [index] INTEGER PRIMARY KEY AUTOINCREMENT,
     id NVARCHAR(100),
@@ -80,7 +80,7 @@ CREATE TABLE SentBox (
     profile_image_url NVARCHAR(500)
 );
 
--- Favorites (frmMain.5.vb).
+-- Favorites (frmMain.LoginFavoritesAndInbox.vb).
 CREATE TABLE Favorites (
     [index] INTEGER PRIMARY KEY AUTOINCREMENT,
     id NVARCHAR(100),

@@ -183,21 +183,14 @@ Partial Public Class frmMain
 
     Private Sub bwFavorites_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bwFavorites.DoWork
         Try
-            Dim str As XDocument = XDocument.Load(System.Environment.CurrentDirectory + "\" + "Favorites.xml")
-            Dim query = From item In str.Elements("statuses").Elements("status")
+            Dim doc As XDocument = XDocument.Load(System.Environment.CurrentDirectory + "\" + "Favorites.xml")
+            Dim query = From item In doc.Elements("statuses").Elements("status")
 
-            Dim q = From item In str.Elements("statuses").Elements("status").Elements("user") Select item
-
-            Dim queryX = From itemX In q
-
-            Dim queryY = From itemY In query
-
-
-            For Each item As XElement In queryY
+            For Each item As XElement In query
 
                 Using con As New SqlCeConnection(My.Settings.TwittXClientConnectionString)
-                Dim str1 As String = "INSERT INTO Favorites(id, name, text, created_at, screen_name, location, description, profile_image_url, followers_count, Is_Following, protected, favourites_count, statuses_count, tweet_id) Values (@id, @name, @text, @created_at, @screen_name, @location, @description, @profile_image_url, @followers_count, @Is_Following, @protected, @favourites_count, @statuses_count, @tweet_id)"
-                Dim cmd As New SqlCeCommand(str1, con)
+                Dim insertQuery As String = "INSERT INTO Favorites(id, name, text, created_at, screen_name, location, description, profile_image_url, followers_count, Is_Following, protected, favourites_count, statuses_count, tweet_id) Values (@id, @name, @text, @created_at, @screen_name, @location, @description, @profile_image_url, @followers_count, @Is_Following, @protected, @favourites_count, @statuses_count, @tweet_id)"
+                Dim cmd As New SqlCeCommand(insertQuery, con)
 
                 cmd.Parameters.Add(New SqlCeParameter("@id", SqlDbType.Int, 60))
                 cmd.Parameters.Add(New SqlCeParameter("@text", SqlDbType.NVarChar, 1500))

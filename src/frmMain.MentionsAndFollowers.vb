@@ -8,18 +8,14 @@ Partial Public Class frmMain
             ' folder, so Mentions.xml must sit in whatever directory the app was started from.
             Dim xmlMentions As XDocument = XDocument.Load(Environment.CurrentDirectory & "\Mentions.xml")
             Dim xmlTweets = From status In xmlMentions.<statuses>.<status>
-            Dim xmlUsers = From user In xmlMentions.<statuses>.<status>.<user>
-            Dim tweets = From status In xmlUsers Select status
-            ' Despite the names, users holds the <status> elements themselves, so each loop item
-            ' is one status and the author fields are read from its <user> child.
-            Dim users = From tweet In xmlTweets Select tweet
-            For Each tweet As XElement In users
+            ' Each loop item is one status; the author fields are read from its <user> child.
+            For Each tweet As XElement In xmlTweets
                 ' Each status gets its own connection, opened and closed around a single insert
                 ' with no transaction, so rows written before a failure stay in the database; Using
                 ' closes the connection when the insert throws.
-                Using cnString As SqlCeConnection = New SqlCeConnection(My.Settings.TwittXClientConnectionString)
+                Using con As SqlCeConnection = New SqlCeConnection(My.Settings.TwittXClientConnectionString)
                 Dim insertQuery As String = "INSERT INTO Tweets(id, name, text, created_at, screen_name, location, description, profile_image_url, followers_count, friends_count, Is_Following, protected, url, mention_id) Values (@id, @name, @text, @created_at, @screen_name, @location, @description, @profile_image_url, @followers_count, @friends_count, @Is_Following, @protected, @url, @mention_id)"
-                Dim InsertCmd As SqlCeCommand = New SqlCeCommand(insertQuery, cnString)
+                Dim InsertCmd As SqlCeCommand = New SqlCeCommand(insertQuery, con)
 
                 ' For fixed-length types such as Int the size argument has no effect; only the
                 ' NVarChar sizes set a length.
@@ -58,15 +54,15 @@ Partial Public Class frmMain
                 InsertCmd.Parameters("@mention_id").Value = tweet.Elements("id").Value
                 InsertCmd.Parameters("@Is_Following").Value = tweet.Elements("user").Elements("following").Value
 
-                cnString.Open()
+                con.Open()
                 ' A mention already in the table (the same file loaded again) is not inserted twice.
-                Dim stored As New SqlCeCommand("SELECT COUNT(*) FROM Tweets WHERE mention_id = @mention_id", cnString)
+                Dim stored As New SqlCeCommand("SELECT COUNT(*) FROM Tweets WHERE mention_id = @mention_id", con)
                 stored.Parameters.Add(New SqlCeParameter("@mention_id", SqlDbType.NVarChar, 300)).Value = tweet.Elements("id").Value
                 If CInt(stored.ExecuteScalar()) = 0 Then InsertCmd.ExecuteNonQuery()
                 ' The pause runs on the worker thread for every row, so a batch of 200 mentions
                 ' adds about 20 seconds to the load.
                 Threading.Thread.Sleep(100)
-                cnString.Close()
+                con.Close()
                 End Using
             Next
         Catch ex As Exception

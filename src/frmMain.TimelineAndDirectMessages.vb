@@ -24,10 +24,7 @@ Partial Public Class frmMain
             Dim doc As XDocument
             doc = XDocument.Load(Environment.CurrentDirectory & "\friends_timeline.xml")
             Dim statusElement = doc.Elements("statuses").Elements("status")
-            Dim userElement = doc.Elements("statuses").Elements("status").Elements("user")
-            Dim userinfo = From user In userElement
-            Dim friends = From statusDisplay In statusElement
-            For Each Status As XElement In friends
+            For Each Status As XElement In statusElement
                 ' A new connection is opened and closed for each status, so every row is committed
                 ' on its own; Using closes it when an insert throws.
                 Using s2 As New SqlCeConnection(My.Settings.TwittXClientConnectionString)
@@ -152,12 +149,8 @@ ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbDirectMsgs.ItemClic
             Dim doc3 As XDocument = XDocument.Load(Environment.CurrentDirectory & "\Direct_Sent.xml")
             Dim DirectMsg = From message In doc2.Elements("direct-messages").Elements("direct_message")
             Dim DirectMsg2 = From message3 In doc3.Elements("direct-messages").Elements("direct_message")
-            Dim DirectMsgInfo As IEnumerable(Of XElement)
-            Dim DirectMsgInfo2 As IEnumerable(Of XElement)
-            DirectMsgInfo = From message2 In DirectMsg
-            DirectMsgInfo2 = From message4 In DirectMsg2
-            If DirectMsgInfo.Elements("id").Count >= 0 Then
-                For Each user As XElement In DirectMsgInfo
+            If DirectMsg.Elements("id").Count >= 0 Then
+                For Each inboxMessage As XElement In DirectMsg
                     Using S As New SqlCeConnection(My.Settings.TwittXClientConnectionString)
                     Dim query As String = "INSERT INTO Inbox(id, sender, text, recipient_id, created_at, sender_screen_name, recipient_screen_name, profile_image_url, message_id) Values (@id, @sender, @text, @recipient_id, @created_at, @sender_screen_name, @recipient_screen_name, @profile_image_url, @message_id)"
                     Dim insertCmd As New SqlCeCommand(query, S)
@@ -173,22 +166,22 @@ ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbDirectMsgs.ItemClic
                     insertCmd.Parameters.Add(New SqlCeParameter("@message_id", SqlDbType.NVarChar, 300))
 
 
-                    insertCmd.Parameters("@created_at").Value = user.Elements("created_at").Value
-                    insertCmd.Parameters("@id").Value = user.Elements("id").Value
-                    insertCmd.Parameters("@text").Value = user.Elements("text").Value
-                    insertCmd.Parameters("@sender").Value = user.Elements("sender_id").Value
-                    insertCmd.Parameters("@recipient_id").Value = user.Elements("recipient_id").Value
-                    insertCmd.Parameters("@sender_screen_name").Value = user.Elements("sender_screen_name").Value
-                    insertCmd.Parameters("@recipient_screen_name").Value = user.Elements("recipient_screen_name").Value
+                    insertCmd.Parameters("@created_at").Value = inboxMessage.Elements("created_at").Value
+                    insertCmd.Parameters("@id").Value = inboxMessage.Elements("id").Value
+                    insertCmd.Parameters("@text").Value = inboxMessage.Elements("text").Value
+                    insertCmd.Parameters("@sender").Value = inboxMessage.Elements("sender_id").Value
+                    insertCmd.Parameters("@recipient_id").Value = inboxMessage.Elements("recipient_id").Value
+                    insertCmd.Parameters("@sender_screen_name").Value = inboxMessage.Elements("sender_screen_name").Value
+                    insertCmd.Parameters("@recipient_screen_name").Value = inboxMessage.Elements("recipient_screen_name").Value
                     ' Inbox rows take the sender's picture and sent rows take the recipient's
                     ' picture, so each row shows the other party.
-                    insertCmd.Parameters("@profile_image_url").Value = user.Elements("sender").Elements("profile_image_url").Value
+                    insertCmd.Parameters("@profile_image_url").Value = inboxMessage.Elements("sender").Elements("profile_image_url").Value
                     ' The message id is written to both id and message_id.
-                    insertCmd.Parameters("@message_id").Value = user.Elements("id").Value
+                    insertCmd.Parameters("@message_id").Value = inboxMessage.Elements("id").Value
                     S.Open()
                     ' A message already in the inbox (the same file loaded again) is not inserted twice.
                     Dim stored As New SqlCeCommand("SELECT COUNT(*) FROM Inbox WHERE message_id = @message_id", S)
-                    stored.Parameters.Add(New SqlCeParameter("@message_id", SqlDbType.NVarChar, 300)).Value = user.Elements("id").Value
+                    stored.Parameters.Add(New SqlCeParameter("@message_id", SqlDbType.NVarChar, 300)).Value = inboxMessage.Elements("id").Value
                     If CInt(stored.ExecuteScalar()) = 0 Then insertCmd.ExecuteNonQuery()
                     S.Close()
                     End Using
@@ -197,8 +190,8 @@ ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbDirectMsgs.ItemClic
 
             ' An exception while filling the inbox skips this whole block, so sent messages are
             ' not loaded on that run.
-            If DirectMsgInfo2.Elements("id").Count >= 0 Then
-                For Each user2 As XElement In DirectMsgInfo2
+            If DirectMsg2.Elements("id").Count >= 0 Then
+                For Each sentMessage As XElement In DirectMsg2
                     Using S2 As New SqlCeConnection(My.Settings.TwittXClientConnectionString)
                     Dim query2 As String = "INSERT INTO SentBox(id, sender_id, text, recipient_id, created_at, sender_screen_name, recipient_screen_name, profile_image_url) Values (@id, @sender_id, @text, @recipient_id, @created_at, @sender_screen_name, @recipient_screen_name, @profile_image_url)"
                     Dim insertCmd2 As New SqlCeCommand(query2, S2)
@@ -210,17 +203,17 @@ ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbDirectMsgs.ItemClic
                     insertCmd2.Parameters.Add(New SqlCeParameter("@recipient_screen_name", SqlDbType.NVarChar, 500))
                     insertCmd2.Parameters.Add(New SqlCeParameter("@created_at", SqlDbType.NVarChar, 300))
                     insertCmd2.Parameters.Add(New SqlCeParameter("@profile_image_url", SqlDbType.NVarChar, 300))
-                    insertCmd2.Parameters("@created_at").Value = user2.Elements("created_at").Value
-                    insertCmd2.Parameters("@id").Value = user2.Elements("id").Value
-                    insertCmd2.Parameters("@text").Value = user2.Elements("text").Value
-                    insertCmd2.Parameters("@sender_id").Value = user2.Elements("sender_id").Value
-                    insertCmd2.Parameters("@recipient_id").Value = user2.Elements("recipient_id").Value
-                    insertCmd2.Parameters("@sender_screen_name").Value = user2.Elements("sender_screen_name").Value
-                    insertCmd2.Parameters("@recipient_screen_name").Value = user2.Elements("recipient_screen_name").Value
-                    insertCmd2.Parameters("@profile_image_url").Value = user2.Elements("recipient").Elements("profile_image_url").Value
+                    insertCmd2.Parameters("@created_at").Value = sentMessage.Elements("created_at").Value
+                    insertCmd2.Parameters("@id").Value = sentMessage.Elements("id").Value
+                    insertCmd2.Parameters("@text").Value = sentMessage.Elements("text").Value
+                    insertCmd2.Parameters("@sender_id").Value = sentMessage.Elements("sender_id").Value
+                    insertCmd2.Parameters("@recipient_id").Value = sentMessage.Elements("recipient_id").Value
+                    insertCmd2.Parameters("@sender_screen_name").Value = sentMessage.Elements("sender_screen_name").Value
+                    insertCmd2.Parameters("@recipient_screen_name").Value = sentMessage.Elements("recipient_screen_name").Value
+                    insertCmd2.Parameters("@profile_image_url").Value = sentMessage.Elements("recipient").Elements("profile_image_url").Value
                     S2.Open()
                     Dim stored As New SqlCeCommand("SELECT COUNT(*) FROM SentBox WHERE id = @id", S2)
-                    stored.Parameters.Add(New SqlCeParameter("@id", SqlDbType.NVarChar, 100)).Value = user2.Elements("id").Value
+                    stored.Parameters.Add(New SqlCeParameter("@id", SqlDbType.NVarChar, 100)).Value = sentMessage.Elements("id").Value
                     If CInt(stored.ExecuteScalar()) = 0 Then insertCmd2.ExecuteNonQuery()
                     S2.Close()
                     End Using
